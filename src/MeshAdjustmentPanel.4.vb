@@ -1,0 +1,80 @@
+Partial Public Class MeshAdjustmentPanel
+    Inherits System.Windows.Forms.UserControl
+
+#Region " Variables "
+
+    ''' <summary>
+    ''' True once the running transformation has ended; TransError acts only while it is False.
+    ''' </summary>
+    Private TransformationCompleted As Boolean ' This is used to see if an error occured or not.
+
+#End Region
+
+#Region "Subs"
+
+    Private Sub TransError(ByVal sender As Object, ByVal e As Object)
+
+        ' Setting the flag first makes any later error call, including one from a handler of this
+        ' event, do nothing until the flag is cleared, so each failure is reported once.
+        If TransformationCompleted = False Then
+            TransformationCompleted = True
+
+            ' Buttons come back before the event is raised, so handlers already see a usable
+            ' panel.
+            EnableButtons()
+
+            RaiseEvent TransformationErrorEventHandler(Me, e)
+
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Events"
+
+    Public Delegate Sub TransformationStartedEventHandlerEventHandler(ByVal myself As Object, ByVal e As Object)
+    Public Delegate Sub TransformationCompletedEventHandlerEventHandler(ByVal myself As Object, ByVal e As Object)
+    Public Delegate Sub TransformationErrorEventHandlerEventHandler(ByVal myself As Object, ByVal e As Object)
+    Public Delegate Sub ControlLoadedEventHandlerEventHandler(ByVal myself As Object, ByVal e As System.EventArgs)
+
+    Public Event TransformationStartedEventHandler As TransformationStartedEventHandlerEventHandler
+    Public Event TransformationCompletedEventHandler As TransformationCompletedEventHandlerEventHandler
+    Public Event TransformationErrorEventHandler As TransformationErrorEventHandlerEventHandler
+    Public Event ControlLoadedEventHandler As ControlLoadedEventHandlerEventHandler
+
+#End Region
+
+#Region "btnsClicks"
+
+    Private Sub btnMatrixReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMatrixReset.Click
+
+        ' Any answer other than Yes leaves all sixteen values unchanged.
+        If MsgBox("Are you sure that you want to reset the transformation matrix?", MsgBoxStyle.YesNo, "Reset Matrix") = MsgBoxResult.Yes Then
+
+            ' Reset the matrix to the original one.
+            Matrix1a.Text = 1
+            ' Together these form the identity: 1 where row number matches column letter (1a, 2B,
+            ' 3C, 4D), 0 elsewhere.
+            Matrix1b.Text = 0
+            Matrix1c.Text = 0
+            Matrix1d.Text = 0
+            Matrix2A.Text = 0
+            Matrix2B.Text = 1
+            Matrix2C.Text = 0
+            Matrix2D.Text = 0
+            Matrix3A.Text = 0
+            Matrix3B.Text = 0
+            Matrix3C.Text = 1
+            Matrix3D.Text = 0
+            Matrix4A.Text = 0
+            Matrix4B.Text = 0
+            Matrix4C.Text = 0
+            Matrix4D.Text = 1
+
+        End If
+
+    End Sub
+
+#End Region
+End Class
