@@ -262,7 +262,7 @@ Option Compare Text
     ''' Sender is always this control, never the row label under the pointer, so the host cannot
     ''' tell which colour is hovered.
     ''' </summary>
-    Private Sub RaiseColorOverEvent(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseMove, Me.MouseMove
+    Private Sub RaiseColorOverEvent(ByVal sender As Object, ByVal e As System.EventArgs) Handles Panel1.MouseMove, Panel1.MouseHover, Me.MouseMove
         RaiseEvent ColorMouseMoveEventHandler(Me, New VOBJLibInterfaces.StartEventArgs())
     End Sub
 

@@ -1,6 +1,5 @@
 Option Compare Text
 
-Imports System.Windows.Forms
 
 <System.Drawing.ToolboxBitmap("C:\Documents\VisualStudioProjects\MyControls\MyControls\Resources\MoveControl.bmp")> _
 Public Class MoveControlButtons
