@@ -84,6 +84,14 @@ Module Program
         AddHandler box.ErrorStatusChanged, Sub(s, bError) Print("TextInputbox1.ErrorStatusChanged", bError)
         AddHandler box.TextValueChanged, Sub(s, e) Print("TextInputbox1.TextValueChanged", s.Text)
 
+        Dim onOff = Place(f, New OnOffInputControlSmall With {.Label = "On/Off", .Size = New Size(110, 24)}, "OnOffInputControlSmall1", 10, 560)
+        AddHandler onOff.CheckedChanged, Sub(s, b) Print("OnOffInputControlSmall1.CheckedChanged", b)
+        Dim threeVal = Place(f, New ThreeValWithAuto With {.AutovalidateValues = True, .DataType = Globals.DataTypes.UnsignedLong, .ExtendedCheck = Globals.ExtendedCheck.NoZero, .X = 1, .Y = 1, .Z = 1, .Scale = 1, .ShowProp = True, .ShowAuto = True}, "ThreeValWithAuto1", 130, 560)
+        AddHandler threeVal.ErrorStatusChanged, Sub(s, b) Print("ThreeValWithAuto1.ErrorStatusChanged", b)
+        Dim angles = Place(f, New RotationAnglesInputControl With {.Size = New Size(290, 29)}, "RotationAnglesInputControl1", 560, 560)
+        AddHandler angles.ErrorStatusChanged, Sub(s, b) Print("RotationAnglesInputControl1.ErrorStatusChanged", b)
+        Dim overlay = Place(f, New TransparentControl With {.Text = "TransparentControl", .Size = New Size(200, 30), .ForeColor = Color.Yellow, .TransparentColor = Color.FromArgb(64, 64, 64), .Opacity = 0.5}, "TransparentControl1", 10, 600)
+
         Application.Run(f)
     End Sub
 

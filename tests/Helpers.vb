@@ -19,4 +19,15 @@ Module Helpers
         End While
         Return done()
     End Function
+
+    ' A named part of a control, found by name as UI automation would.
+    Function Part(ByVal c As Control, ByVal name As String) As Object
+        Return c.Controls.Find(name, True)(0)
+    End Function
+
+    ' Clicks a control the way the mouse does, through its OnClick.
+    Sub Click(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
 End Module
