@@ -27,9 +27,9 @@ Module Program
     End Function
 
     <STAThread()>
-    Sub Main()
+    Sub Main(ByVal args() As String)
         Application.EnableVisualStyles()
-        Dim f As New Form With {.Text = "MyControls example", .Size = New Size(1000, 720)}
+        Dim f As New Form With {.Text = "MyControls example", .Size = New Size(1120, 980)}
 
         Dim glabel = Place(f, New GLabel With {.Text = "GLabel", .Size = New Size(200, 30), .BeginColor = Color.White, .EndColor = Color.SteelBlue}, "GLabel1", 10, 10)
         Dim grp = Place(f, New GrpBox With {.Text = "GrpBox", .Size = New Size(200, 70)}, "GrpBox1", 10, 50)
@@ -91,6 +91,28 @@ Module Program
         Dim angles = Place(f, New RotationAnglesInputControl With {.Size = New Size(290, 29)}, "RotationAnglesInputControl1", 560, 560)
         AddHandler angles.ErrorStatusChanged, Sub(s, b) Print("RotationAnglesInputControl1.ErrorStatusChanged", b)
         Dim overlay = Place(f, New TransparentControl With {.Text = "TransparentControl", .Size = New Size(200, 30), .ForeColor = Color.Yellow, .TransparentColor = Color.FromArgb(64, 64, 64), .Opacity = 0.5}, "TransparentControl1", 10, 600)
+
+        ' The mesh panel, joined to the OBJ mesh named on the command line.
+        Dim panelMesh = Place(f, New MeshAdjustmentPanel, "MeshAdjustmentPanel1", 10, 650)
+        Dim mesh As ObjMesh.Mesh = Nothing
+        AddHandler panelMesh.TransformationStartedEventHandler, Sub(s, e) Print("MeshAdjustmentPanel1.TransformationStartedEventHandler", e)
+        AddHandler panelMesh.TransformationErrorEventHandler, Sub(s, e) Print("MeshAdjustmentPanel1.TransformationErrorEventHandler", e)
+        AddHandler panelMesh.TransformationCompletedEventHandler,
+            Sub(s, e)
+                Print("MeshAdjustmentPanel1.TransformationCompletedEventHandler", e)
+                If mesh IsNot Nothing Then
+                    Console.WriteLine("  points: " & String.Join(" ", mesh.Points.ConvertAll(Function(p) "(" & String.Join(", ", p) & ")")))
+                End If
+            End Sub
+        If args.Length > 0 Then
+            mesh = ObjMesh.Mesh.Load(args(0))
+            panelMesh.ObjectInfo = mesh
+            panelMesh.TransformationMatrixBuilder = New ObjMesh.MatrixBuilder
+            panelMesh.MessageAgent = New ObjMesh.ConsoleMessenger
+            panelMesh.meshTransformer = mesh
+            panelMesh.meshRippler = mesh
+            panelMesh.meshCloner = mesh
+        End If
 
         Application.Run(f)
     End Sub

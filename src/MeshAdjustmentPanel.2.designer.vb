@@ -1,6 +1,7 @@
 Partial Class MeshAdjustmentPanel
     Inherits System.Windows.Forms.UserControl
 
+    Private components As System.ComponentModel.IContainer
     Friend WithEvents pObjAdj As System.Windows.Forms.Panel
     Friend WithEvents btnAdjObjHelp As System.Windows.Forms.Button
     Friend WithEvents pAdjEffectRipple As System.Windows.Forms.Panel

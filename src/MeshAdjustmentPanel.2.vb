@@ -68,7 +68,7 @@ Partial Public Class MeshAdjustmentPanel
                 Case "ctr x" : transformer.CenterX()
                 Case "ctr y" : transformer.CenterY()
                 Case "ctr z" : transformer.CenterZ()
-                Case "ctr all" : transformer.CenterAll()
+                Case "ctr all", "ctr  all" : transformer.CenterAll()
             End Select
         Else
             NoTransformerInterfaceError(1, "DoWhat - " & opt)

@@ -8,6 +8,29 @@ Partial Public Class MeshAdjustmentPanel
     ''' </summary>
     Private TransformationCompleted As Boolean ' This is used to see if an error occured or not.
 
+    Private m_HelpKeyword As String = ""
+    Private m_HelpNamespace As String = ""
+    Private m_Loading As Boolean = False
+    Private m_Loading2 As Boolean = False
+    Private m_ButtonList As New List(Of Button)
+    ''' <summary>
+    ''' The section toggles: created here, not in New(), because the handlers that read them
+    ''' already run inside InitializeComponent.
+    ''' </summary>
+    Private lEnabledTransVal As New List(Of Boolean)
+    Private lEnabledTransPic As New List(Of PictureBox)
+    Private lEnabledTransY As New List(Of Integer)
+    Private lEnabledTransLab As New List(Of TransparentControl)
+    Private lAdjEffectTabPics As New List(Of PictureBox)
+    Private lAdjEffectTabPanels As New List(Of Panel)
+
+    Private objinfo As VOBJLibInterfaces.IObjectInfo
+    Private matrixbuilder As VOBJLibInterfaces.IMatrixBuilder
+    Private messenger As VOBJLibInterfaces.IMessaging
+    Private transformer As VOBJLibInterfaces.IMeshManipulator
+    Private rippler As VOBJLibInterfaces.IRippleMesh
+    Private cloner As VOBJLibInterfaces.ICloneMesh
+
 #End Region
 
 #Region "Subs"

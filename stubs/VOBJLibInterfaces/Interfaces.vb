@@ -14,6 +14,8 @@ Namespace VOBJLibInterfaces
         End Sub
     End Class
 
+    Public Delegate Sub TransformationEventHandler(ByVal sender As Object, ByVal e As StartEventArgs)
+
     Public Enum eMeshAxis
         eX_Axis = 1
         eY_Axis = 2
@@ -114,9 +116,9 @@ Namespace VOBJLibInterfaces
     End Interface
 
     Public Interface IMeshManipulator
-        Event TransformationStarted(ByVal sender As Object, ByVal e As StartEventArgs)
-        Event TransformationCompleted(ByVal sender As Object, ByVal e As StartEventArgs)
-        Event TransformationError(ByVal sender As Object, ByVal e As StartEventArgs)
+        Event TransformationStarted As TransformationEventHandler
+        Event TransformationCompleted As TransformationEventHandler
+        Event TransformationError As TransformationEventHandler
         Property Settings As IMeshAdjustmentSettings
         Sub FlipX()
         Sub FlipY()
@@ -138,17 +140,17 @@ Namespace VOBJLibInterfaces
     End Interface
 
     Public Interface IRippleMesh
-        Event TransformationStarted(ByVal sender As Object, ByVal e As StartEventArgs)
-        Event TransformationCompleted(ByVal sender As Object, ByVal e As StartEventArgs)
-        Event TransformationError(ByVal sender As Object, ByVal e As StartEventArgs)
+        Event TransformationStarted As TransformationEventHandler
+        Event TransformationCompleted As TransformationEventHandler
+        Event TransformationError As TransformationEventHandler
         Property RippleSettings As IRippleMeshSettings
         Sub RippleMesh()
     End Interface
 
     Public Interface ICloneMesh
-        Event TransformationStarted(ByVal sender As Object, ByVal e As StartEventArgs)
-        Event TransformationCompleted(ByVal sender As Object, ByVal e As StartEventArgs)
-        Event TransformationError(ByVal sender As Object, ByVal e As StartEventArgs)
+        Event TransformationStarted As TransformationEventHandler
+        Event TransformationCompleted As TransformationEventHandler
+        Event TransformationError As TransformationEventHandler
         Property CloneSettings As ICloneSettings
         Sub CloneObject(ByVal x As Double, ByVal y As Double, ByVal z As Double, ByVal nx As Double, ByVal ny As Double, ByVal nz As Double)
     End Interface
