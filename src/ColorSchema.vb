@@ -98,15 +98,13 @@ Public Class ColorSchema
 
 	<Category("Default")> Public Property Schema() As Integer
 		Get
-			' The designer starts Tag as the string "1", matching the checked Schema1; the setter
+			' The designer starts Tag as the string "1", matching the checked Schema1; the change handler
 			' later stores an Integer, and CInt reads both.
 			Return CInt(Me.prpSchema.Tag)
 		End Get
 		Set(ByVal Value As Integer)
-			' Tag is stored before Checked changes, so the change handler sees equal numbers:
-			' setting Schema neither recolours the buttons nor raises CheckedChanged. Values
-			' outside 1 to 4 are stored but check no button.
-			Me.prpSchema.Tag = Value
+			' Checking the button lets the change handler store the schema, recolour the buttons
+			' and raise CheckedChanged. Values outside 1 to 4 are ignored.
 			Select Case Value
 				Case 1
 					Me.Schema1.Checked = True
@@ -121,9 +119,9 @@ Public Class ColorSchema
 	End Property
 
 	Private Sub Schema_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Schema1.CheckedChanged, Schema2.CheckedChanged, Schema3.CheckedChanged, Schema4.CheckedChanged
-		' Only acts when the sender's number differs from the stored schema, so repeat calls for
-		' the current schema do nothing.
-		If Not CInt(Me.prpSchema.Tag) = CInt(sender.tag) Then
+		' Only acts for the button being checked, and only when its number differs from the
+		' stored schema, so the button losing the check and repeat calls do nothing.
+		If sender.Checked AndAlso Not CInt(Me.prpSchema.Tag) = CInt(sender.tag) Then
 			Me.prpSchema.Tag = CInt(sender.tag)
 			Dim i As Integer = 0
 			Dim curctrtype As System.Type

@@ -44,8 +44,8 @@ Public Class ColorSchemaSmall
                 prpSchema.Width = m_Num * 26 - 2
                 Me.Width = m_Num * 26 - 2
                 Me.Width = m_Num * 26 - 2
-                If prpSchema.Tag < value Then
-                    prpSchema.Tag = 1
+                If prpSchema.Tag > value Then
+                    Schema1.Checked = True
                     Schema_CheckedChanged(Schema1, EventArgs.Empty)
                 End If
             End If
@@ -155,7 +155,7 @@ Public Class ColorSchemaSmall
         End Try
 
         'execute the rest of code only if sender was either Schema1 or ..., but not other control that happens to be on the same form, or, actually on same TabPage
-        If CurVal <> 0 Then
+        If CurVal <> 0 And sender.Checked Then
             'is this event for a new selection ?
             If CInt(prpSchema.Tag) <> CurVal Then
                 'yes - update current schema and associated property value

@@ -27,7 +27,12 @@ Module Helpers
 
     ' Clicks a control the way the mouse does, through its OnClick.
     Sub Click(ByVal c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+        Fire(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    ' Raises a mouse or keyboard event on a control through its protected On... method.
+    Sub Fire(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
         Application.DoEvents()
     End Sub
 End Module

@@ -1,0 +1,184 @@
+Imports MyControls
+
+''' <summary>Jobs 1 to 11 of the library, each through the control as a host uses it.</summary>
+Public Class ControlsTests
+    Private Shared Function Near(ByVal a As Color, ByVal b As Color) As Boolean
+        Return Math.Abs(CInt(a.R) - b.R) < 40 AndAlso Math.Abs(CInt(a.G) - b.G) < 40 AndAlso Math.Abs(CInt(a.B) - b.B) < 40
+    End Function
+
+    <Fact>
+    Sub GLabel_PaintsTheGradientFromEndToBeginColorWithHatchedEdges()
+        Dim g As New GLabel With {.Text = "", .Size = New Size(200, 30), .EndColor = Color.Red, .BeginColor = Color.Blue}
+        Using f As Form = Host(g), bmp As New Bitmap(200, 30)
+            g.DrawToBitmap(bmp, New Rectangle(0, 0, 200, 30))
+            Assert.True(Near(bmp.GetPixel(8, 15), Color.Red))
+            Assert.True(Near(bmp.GetPixel(190, 15), Color.Blue))
+            Dim edge = Enumerable.Range(0, 200).Count(Function(x) bmp.GetPixel(x, 28) = Color.FromArgb(255, 0, 0, 0))
+            Assert.InRange(edge, 100, 200)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub GrpBoxAndRadioBtn_BehaveAsTheirBases()
+        Dim box As New GrpBox With {.Text = "Box"}
+        Dim r1 As New RadioBtn With {.Checked = True}, r2 As New RadioBtn
+        box.Controls.Add(r1)
+        box.Controls.Add(r2)
+        Using f As Form = Host(box)
+            r2.Checked = True
+            Assert.False(r1.Checked)
+            Assert.Equal("Box", box.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub CustomPanel_NewSettKeyRaisesTagChanged()
+        Dim p As New CustomPanel
+        Dim got As New List(Of String)
+        AddHandler p.TagChanged, Sub(sender, key) got.Add(key)
+        p.SettKey = "colors"
+        p.SettKey = "colors"
+        p.Tag = "t1"
+        Assert.Equal(New String() {"colors"}, got.ToArray())
+        Assert.Equal("t1", p.Tag)
+    End Sub
+
+    Private Function FaderEvents(ByVal fader As FadingLabel) As List(Of String)
+        Dim got As New List(Of String)
+        AddHandler fader.FaderStarted, Sub(s, cross) got.Add("started " & cross)
+        AddHandler fader.FaderPaused, Sub(s, cross) got.Add("paused " & cross)
+        AddHandler fader.FaderContinued, Sub(s, cross) got.Add("continued " & cross)
+        AddHandler fader.FaderFinished, Sub(s, cross) got.Add("finished " & cross)
+        Return got
+    End Function
+
+    <Fact>
+    Sub FadingLabel_FadeAndCrossFadeRunToTheEnd()
+        Dim fader As New FadingLabel With {.ffText = "Hello", .ffDisplayPause = 50, .ffTransitionStep = 20, .Size = New Size(100, 20)}
+        Dim under As New Label With {.Text = "under", .Location = New Point(0, 40)}
+        Dim got = FaderEvents(fader)
+        Using f As Form = Host(fader)
+            f.Controls.Add(under)
+            fader.Fade()
+            Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.IDLE, 5000))
+            fader.CrossFade(under)
+            Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.IDLE, 5000))
+            Assert.True(under.Visible)
+        End Using
+        Assert.Equal({"started False", "paused False", "continued False", "finished False",
+                      "started True", "paused True", "continued True", "finished True"}, got)
+    End Sub
+
+    <Fact>
+    Sub FadingLabel_AbortEndsARunAndManualModeIsDrivenByFadeInAndFadeOut()
+        Dim fader As New FadingLabel With {.ffText = "Hello", .ffDisplayPause = 60000, .ffTransitionStep = 20, .Size = New Size(100, 20)}
+        Dim got = FaderEvents(fader)
+        Using f As Form = Host(fader)
+            fader.Fade()
+            Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.PAUSE, 5000))
+            fader.AbortFader()
+            Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.IDLE, 5000))
+            fader.ffAutoFade = False
+            fader.Fade()
+            fader.FadeIn()
+            Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.PAUSE, 5000))
+            Application.DoEvents()
+            Assert.Equal(FadingLabel.FadeFlag.PAUSE, fader.ffStatus)
+            fader.FadeOut()
+            Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.IDLE, 5000))
+        End Using
+        Assert.Equal({"started False", "paused False", "finished False", "started False", "paused False", "finished False"}, got)
+    End Sub
+
+    Public Class ColorItem
+        Public ID, R, G, B As Integer
+    End Class
+
+    <Fact>
+    Sub ColorListControl_BuildsRowsSizesItselfAndRaisesMouseEvents()
+        Dim list As New ColorListControl
+        Dim got As New List(Of String)
+        AddHandler list.ColorMouseMoveEventHandler, Sub(s, e) got.Add("move")
+        AddHandler list.ColorMouseLeaveEventHandler, Sub(s, e) got.Add("leave")
+        Using f As Form = Host(list)
+            list.LoadColorList(New List(Of ColorItem) From {New ColorItem With {.ID = 7, .R = 1, .G = 2, .B = 3}, New ColorItem With {.ID = 8, .R = 255, .G = 0, .B = 9}})
+            list.AddNew(9, 10, 20, 30)
+            list.RenderList()
+            Assert.Equal(3, list.Count)
+            Assert.Equal(19 * 3 + 3, list.Height)
+            Assert.Equal("  255 , 0 , 9", Part(list, "rgblbl2").Text)
+            Assert.Equal("8", Part(list, "idlbl2").Text)
+            Assert.Equal(Color.FromArgb(255, 10, 20, 30), Part(list, "collbl3").BackColor)
+            For i = 4 To 20
+                list.AddNew(i, 0, 0, 0)
+            Next
+            list.RenderList()
+            Assert.Equal(288, list.Height)
+            Dim panel As Control = Part(list, "Panel1")
+            Fire(panel, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
+            Fire(panel, "OnMouseHover", EventArgs.Empty)
+            Fire(list, "OnMouseLeave", EventArgs.Empty)
+            list.ClearList()
+            list.RenderList()
+            Assert.Equal(0, list.Count)
+            Assert.Equal(1, list.Height)
+        End Using
+        Assert.Equal({"move", "move", "leave"}, got)
+    End Sub
+
+    <Fact>
+    Sub ColorSchema_ClickOrSchemaRaisesCheckedChanged()
+        Dim c As New ColorSchema
+        Dim got As New List(Of Integer)
+        AddHandler c.CheckedChanged, Sub(s, n) got.Add(n)
+        Using f As Form = Host(c)
+            Click(Part(c, "Schema3"))
+            c.Schema = 2
+        End Using
+        Assert.Equal({3, 2}, got)
+        Assert.Equal(2, c.Schema)
+    End Sub
+
+    <Fact>
+    Sub ColorSchemaSmall_NumberOfSchemasSizesTheStripAndKeepsAVisibleChoice()
+        Dim c As New ColorSchemaSmall
+        Dim got As New List(Of Integer)
+        AddHandler c.CheckedChanged, Sub(s, n) got.Add(n)
+        Using f As Form = Host(c)
+            c.NumberOfSchemas = 8
+            Assert.Equal(8 * 26 - 2, c.Width)
+            Click(Part(c, "Schema6"))
+            c.NumberOfSchemas = 7
+            Assert.Equal(6, c.Schema)
+            c.NumberOfSchemas = 4
+            Assert.Equal(1, c.Schema)
+            Assert.True(Part(c, "Schema1").Checked)
+            c.Schema = 3
+        End Using
+        Assert.Equal({6, 1, 3}, got)
+    End Sub
+
+    <Fact>
+    Sub MoveControlButtons_HoldingRepeatsTheActionFasterUntilReleased()
+        Dim m As New MoveControlButtons With {.TimeInit = 40, .TimeMin = 5, .TimeDecrement = 10, .TimeDecIntervall = 1}
+        Dim got As New List(Of String)
+        AddHandler m.ControlActionEventHandler, Sub(s, a) got.Add(a)
+        Using f As Form = Host(m)
+            Dim up As Button = Part(m, "CtrlUp")
+            Dim before = up.BackColor
+            Fire(up, "OnMouseEnter", EventArgs.Empty)
+            Assert.True(up.BackColor.R > before.R OrElse before.R = 255)
+            Fire(up, "OnMouseLeave", EventArgs.Empty)
+            Assert.Equal(before, up.BackColor)
+            Fire(up, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.True(PumpUntil(Function() got.Count >= 5, 3000))
+            Dim timer As Timer = m.GetType().GetProperty("Timer1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(m)
+            Assert.Equal(5, timer.Interval)
+            Fire(up, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Dim n = got.Count
+            PumpUntil(Function() False, 200)
+            Assert.Equal(n, got.Count)
+            Assert.All(got, Sub(a) Assert.Equal(CStr(up.Tag), a))
+        End Using
+    End Sub
+End Class
