@@ -203,6 +203,7 @@ Partial Public Class RGBColorSlider
         ' The swatch click handler is attached here rather than with Handles.
         m_ColDialog = New ColorDialog
         AddHandler colRGB.Click, AddressOf OpenColorDialog
+        pLetters.Controls.Add(txtInput)
         UpdateSliders()
     End Sub
     Private Sub OpenColorDialog(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -286,7 +287,7 @@ Partial Public Class RGBColorSlider
         txtInput.Focus()
     End Sub
 
-    Private WithEvents txtInput As TextBox
+    Private WithEvents txtInput As New TextBox With {.Visible = False}
     Private Sub txtInput_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtInput.KeyDown
         If e.KeyCode = Keys.Enter Then
             ' Unchanged text just closes the editor.

@@ -181,4 +181,74 @@ Public Class ControlsTests
             Assert.All(got, Sub(a) Assert.Equal(CStr(up.Tag), a))
         End Using
     End Sub
+
+    Private Sub CheckPrecision(ByVal c As UserControl, ByVal got As List(Of Integer))
+        Using f As Form = Host(c)
+            Click(Part(c, "pre3"))
+            Assert.Equal(3, CType(c, Object).Precision)
+            Assert.Equal(3, got.Last())
+            CType(c, Object).Precision = -1
+            Assert.True(Part(c, "preoff").Checked)
+            Assert.Equal(-1, got.Last())
+        End Using
+    End Sub
+
+    <Fact>
+    Sub PrecisionInputs_ClickOrPrecisionRaisesValueChangedAndReadsBack()
+        Dim big As New PrecisionInput, small As New PrecisionInputSmall
+        Dim gotBig As New List(Of Integer), gotSmall As New List(Of Integer)
+        AddHandler big.ValueChanged, Sub(s) gotBig.Add(s.Precision)
+        AddHandler small.ValueChanged, Sub(s) gotSmall.Add(s.Precision)
+        CheckPrecision(big, gotBig)
+        CheckPrecision(small, gotSmall)
+    End Sub
+
+    <Fact>
+    Sub RGBColorSlider_ValuesSetTheColourEditingAndDialog()
+        Dim s As New RGBColorSlider
+        Dim got As New List(Of Color)
+        AddHandler s.ColorChanged, Sub(sender, c) got.Add(c)
+        Using f As Form = Host(s)
+            s.R = 10
+            s.G = 20
+            s.B = 30
+            s.Alpha = 255
+            Assert.Equal(Color.FromArgb(255, 10, 20, 30), got.Last())
+            Dim h = s.Height, w = s.Width
+            s.ShowAlpha = Not s.ShowAlpha
+            s.ShowValues = Not s.ShowValues
+            Assert.Equal(11, Math.Abs(s.Height - h))
+            Assert.Equal(30, Math.Abs(s.Width - w))
+            ' Double-click a value, type, Enter takes a number from 0 to 255; Escape drops it.
+            Dim editor As TextBox = CType(Part(s, "pLetters"), Control).Controls.OfType(Of TextBox)().Single()
+            Fire(Part(s, "gValue"), "OnDoubleClick", EventArgs.Empty)
+            Assert.True(editor.Visible)
+            editor.Text = "200"
+            Fire(editor, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            Assert.False(editor.Visible)
+            Assert.Equal(200, s.G)
+            Assert.Equal(Color.FromArgb(255, 10, 200, 30), got.Last())
+            For Each key In {Keys.Enter, Keys.Escape}
+                Fire(Part(s, "gValue"), "OnDoubleClick", EventArgs.Empty)
+                editor.Text = If(key = Keys.Enter, "256", "7")
+                Fire(editor, "OnKeyDown", New KeyEventArgs(key))
+                Assert.Equal(200, s.G)
+            Next
+            ' Clicking the swatch opens the colour dialog.
+            Dim opened As Form = Nothing
+            Dim closer As New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                            If d IsNot f Then
+                                                opened = d
+                                                d.DialogResult = DialogResult.Cancel
+                                            End If
+                                        Next
+                                    End Sub
+            closer.Start()
+            Click(Part(s, "colRGB"))
+            closer.Stop()
+            Assert.NotNull(opened)
+        End Using
+    End Sub
 End Class
