@@ -235,20 +235,7 @@ Public Class ControlsTests
                 Assert.Equal(200, s.G)
             Next
             ' Clicking the swatch opens the colour dialog.
-            Dim opened As Form = Nothing
-            Dim closer As New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                            If d IsNot f Then
-                                                opened = d
-                                                d.DialogResult = DialogResult.Cancel
-                                            End If
-                                        Next
-                                    End Sub
-            closer.Start()
-            Click(Part(s, "colRGB"))
-            closer.Stop()
-            Assert.NotNull(opened)
+            Assert.NotNull(Answering(DialogResult.Cancel, Sub() Click(Part(s, "colRGB"))))
         End Using
     End Sub
 End Class

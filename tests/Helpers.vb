@@ -35,4 +35,22 @@ Module Helpers
         c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
         Application.DoEvents()
     End Sub
+
+    ' Runs action, answering each modal dialog it opens with result; returns the last dialog answered.
+    Function Answering(ByVal result As DialogResult, ByVal action As Action) As Form
+        Dim answered As Form = Nothing
+        Dim answer As New Timer With {.Interval = 200}
+        AddHandler answer.Tick, Sub()
+                                    For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If d.Modal Then
+                                            answered = d
+                                            d.DialogResult = result
+                                        End If
+                                    Next
+                                End Sub
+        answer.Start()
+        action()
+        answer.Stop()
+        Return answered
+    End Function
 End Module

@@ -158,16 +158,8 @@ Public Class MeshPanelTests
         Assert.Equal(10, mesh.Points.Count)
         Assert.Equal({-11.0, 3, 1}, Point(6))
         ' Reset Matrix asks first; Yes puts the identity back.
-        Dim answer As New Timer With {.Interval = 200}
-        AddHandler answer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                        If f.Text = "Reset Matrix" Then f.DialogResult = DialogResult.Yes
-                                    Next
-                                End Sub
-        answer.Start()
         Click(Part(panel, "imgAdjEffectTabMatrix"))
-        Press("btnMatrixReset")
-        answer.Stop()
+        Assert.Equal("Reset Matrix", Answering(DialogResult.Yes, Sub() Press("btnMatrixReset")).Text)
         Assert.Equal("0", Part(panel, "Matrix1d").Text)
     End Sub
 
