@@ -44,9 +44,9 @@ Public Class ColorSchemaSmall
                 prpSchema.Width = m_Num * 26 - 2
                 Me.Width = m_Num * 26 - 2
                 Me.Width = m_Num * 26 - 2
+                ' A chosen schema that is no longer shown falls back to schema 1.
                 If prpSchema.Tag > value Then
                     Schema1.Checked = True
-                    Schema_CheckedChanged(Schema1, EventArgs.Empty)
                 End If
             End If
         End Set
