@@ -32,6 +32,12 @@ Partial Public Class ThreeValWithAuto
         End Get
     End Property
 
+    Private ReadOnly Property Labels() As Control()
+        Get
+            Return New Control() {lblValue1, lblValue2, lblValue3, chkProp, chkAuto}
+        End Get
+    End Property
+
 #Region "Values"
     <Category("Data")> Public Property X() As Double
         Get
@@ -220,7 +226,7 @@ Partial Public Class ThreeValWithAuto
             Return lblValue1.Font
         End Get
         Set(ByVal value As Font)
-            For Each c As Control In New Control() {lblValue1, lblValue2, lblValue3, chkProp, chkAuto}
+            For Each c As Control In Labels
                 c.Font = value
             Next
         End Set
@@ -230,7 +236,7 @@ Partial Public Class ThreeValWithAuto
             Return lblValue1.ForeColor
         End Get
         Set(ByVal value As Color)
-            For Each c As Control In New Control() {lblValue1, lblValue2, lblValue3, chkProp, chkAuto}
+            For Each c As Control In Labels
                 c.ForeColor = value
             Next
         End Set
