@@ -119,9 +119,10 @@ Public Class ColorSchema
 	End Property
 
 	Private Sub Schema_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Schema1.CheckedChanged, Schema2.CheckedChanged, Schema3.CheckedChanged, Schema4.CheckedChanged
-		' Only acts for the button being checked, and only when its number differs from the
-		' stored schema, so the button losing the check and repeat calls do nothing.
-		If sender.Checked AndAlso Not CInt(Me.prpSchema.Tag) = CInt(sender.tag) Then
+		' Only acts for the button being checked that already carries its number, and only when
+		' that number differs from the stored schema, so the button losing the check, the
+		' designer checking Schema1 before its Tag is set, and repeat calls do nothing.
+		If sender.Checked AndAlso IsNumeric(sender.tag) AndAlso Not CInt(Me.prpSchema.Tag) = CInt(sender.tag) Then
 			Me.prpSchema.Tag = CInt(sender.tag)
 			Dim i As Integer = 0
 			Dim curctrtype As System.Type

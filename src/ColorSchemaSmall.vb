@@ -39,11 +39,11 @@ Public Class ColorSchemaSmall
             ' Values outside 1 to 8, or equal to the current count, are ignored without error.
             If m_Num <> value And value > 0 And value < 9 Then
                 m_Num = value
-                ' Each button is 24 px wide on a 26 px pitch, so the last gap is dropped, e.g. 4
-                ' schemas give 4 * 26 - 2 = 102 px and 8 give 206 px.
-                prpSchema.Width = m_Num * 26 - 2
-                Me.Width = m_Num * 26 - 2
-                Me.Width = m_Num * 26 - 2
+                ' The strip ends where the last shown button ends, as the buttons scale with the
+                ' font.
+                prpSchema.Width = prpSchema.Controls("Schema" & m_Num).Right
+                Me.Width = prpSchema.Controls("Schema" & m_Num).Right
+                Me.Width = prpSchema.Controls("Schema" & m_Num).Right
                 ' A chosen schema that is no longer shown falls back to schema 1.
                 If prpSchema.Tag > value Then
                     Schema1.Checked = True
@@ -81,9 +81,9 @@ Public Class ColorSchemaSmall
     End Sub
 
     Private Sub ColorSchemaSmall_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        prpSchema.Width = m_Num * 26 - 2
-        Me.Width = m_Num * 26 - 2
-        Me.Width = m_Num * 26 - 2
+        prpSchema.Width = prpSchema.Controls("Schema" & m_Num).Right
+        Me.Width = prpSchema.Controls("Schema" & m_Num).Right
+        Me.Width = prpSchema.Controls("Schema" & m_Num).Right
 
 
         'tooltips and visual format
@@ -128,14 +128,11 @@ Public Class ColorSchemaSmall
         Set(ByVal value As Integer)
             'if new value is different from the old and value > 0 and <=8 (0 reserved for custom schema)
             If prpSchema.Tag <> value And value > 0 And value < 9 Then
-                prpSchema.Tag = value
                 Try
-                    ' Checking the button fires Schema_CheckedChanged, but Tag already equals
-                    ' value, so only the RaiseEvent below notifies listeners. Before Load fills
-                    ' m_List the index throws and is swallowed: Tag changes but no event is
-                    ' raised.
+                    ' Checking the button lets Schema_CheckedChanged store the schema, recolour
+                    ' the buttons and raise CheckedChanged. Before Load fills m_List the index
+                    ' throws and is swallowed, so nothing changes.
                     m_List(value - 1).Checked = True
-                    RaiseEvent CheckedChanged(Me, CInt(prpSchema.Tag))
                 Catch ex As Exception
 
                 End Try

@@ -218,8 +218,8 @@ Public Class FadingLabel
                 Me.BringToFront()
             End If
             InitForm()
+            m_CrossFade = False
             If m_Autofade = True Then
-                m_CrossFade = False
                 Status = FadeFlag.FADEIN
                 m_Timer.Enabled = True
                 m_Form.Show()
@@ -244,8 +244,8 @@ Public Class FadingLabel
             ' Must follow InitForm, since the cross form copies the overlay's position.
             InitCrossForm()
 
+            m_CrossFade = True
             If Me.m_Autofade Then
-                m_CrossFade = True
                 Status = FadeFlag.FADEIN
                 Me.m_Form.BringToFront()
                 m_Timer.Enabled = True

@@ -122,7 +122,7 @@ Imports System.ComponentModel
     ''' Fires for the button losing its check as well as the one gaining it, so sender is not always
     ''' the checked button.
     ''' </summary>
-    Private Sub pre_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles pre8.CheckedChanged, pre7.CheckedChanged, pre6.CheckedChanged, pre5.CheckedChanged, pre4.CheckedChanged, pre3.CheckedChanged, pre2.CheckedChanged, pre1.CheckedChanged, pre0.CheckedChanged, preoff.CheckedChanged
+    Private Sub pre_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Every button's Tag must be a string that converts to Integer, or this throws; the Tags
         ' run from "-1" for Off to "8".
         prpPrecision.Tag = CInt(sender.tag)

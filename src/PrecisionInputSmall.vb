@@ -104,7 +104,7 @@ Imports System.ComponentModel
             End Select
         End Set
     End Property
-    Private Sub pre_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles preoff.CheckedChanged, pre0.CheckedChanged, pre1.CheckedChanged, pre2.CheckedChanged, pre3.CheckedChanged, pre4.CheckedChanged, pre5.CheckedChanged, pre6.CheckedChanged, pre7.CheckedChanged, pre8.CheckedChanged
+    Private Sub pre_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
         ' CheckedChanged fires for the button losing the check as well as for the one gaining it,
         ' so this runs, and ValueChanged is raised, more than once per change.
         prpPrecision.Tag = CInt(sender.tag)

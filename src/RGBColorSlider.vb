@@ -67,7 +67,7 @@ Partial Public Class RGBColorSlider
         End Set
     End Property
 
-    Private m_Alpha As Integer
+    Private m_Alpha As Integer = 255
     <Category("Data")> _
     Public Property Alpha() As Integer
         Get
@@ -148,7 +148,6 @@ Partial Public Class RGBColorSlider
         m_ValuesTextColor = rValue.ForeColor
         m_ValuesBackColor = rValue.BackColor
         ' Add any initialization after the InitializeComponent() call.
-        eventshandlers = New ArrayList
     End Sub
 
     ''' <summary>
@@ -195,7 +194,7 @@ Partial Public Class RGBColorSlider
         UpdateValues()
     End Sub
 
-    Private Sub ValChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollG.ValueChanged, HScrollB.ValueChanged, HscrollR.ValueChanged
+    Private Sub ValChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles HScrollG.ValueChanged, HScrollB.ValueChanged, HscrollR.ValueChanged, HScrollAlpha.ValueChanged
         UpdateValues()
     End Sub
 
@@ -216,9 +215,9 @@ Partial Public Class RGBColorSlider
         ' 1 is DialogResult.OK; Cancel leaves the colour unchanged.
         If result = 1 Then
             If m_ColDialog.Color.R <> m_Red Or m_ColDialog.Color.G <> m_Green Or m_ColDialog.Color.B <> m_Blue Then
-                m_Red = m_ColDialog.Color.R
-                m_Green = m_ColDialog.Color.G
-                m_Blue = m_ColDialog.Color.B
+                R = m_ColDialog.Color.R
+                G = m_ColDialog.Color.G
+                B = m_ColDialog.Color.B
                 UpdateColors()
                 UpdateToolTips()
                 RaiseEvent ColorChanged(Me, ColorResult)
@@ -271,7 +270,7 @@ Partial Public Class RGBColorSlider
             Next
         End RaiseEvent
     End Event
-    Dim eventshandlers As ArrayList
+    Dim eventshandlers As New ArrayList
     ''' <summary>
     ''' Places the editor over the double-clicked label; Tag remembers which label is being edited.
     ''' </summary>
@@ -304,13 +303,13 @@ Partial Public Class RGBColorSlider
                         ' These names must match the designer names of the value labels.
                         Select Case LCase(txtInput.Tag.name)
                             Case "rvalue"
-                                m_Red = CInt(txtInput.Text)
+                                R = CInt(txtInput.Text)
                             Case "gvalue"
-                                m_Green = CInt(txtInput.Text)
+                                G = CInt(txtInput.Text)
                             Case "bvalue"
-                                m_Blue = CInt(txtInput.Text)
+                                B = CInt(txtInput.Text)
                             Case "avalue"
-                                m_Alpha = CInt(txtInput.Text)
+                                Alpha = CInt(txtInput.Text)
                         End Select
                         UpdateColors()
                         UpdateToolTips()

@@ -86,8 +86,19 @@ Public Class ControlsTests
             Assert.Equal(FadingLabel.FadeFlag.PAUSE, fader.ffStatus)
             fader.FadeOut()
             Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.IDLE, 5000))
+            ' A manual cross-fade after a manual fade hides its control while paused.
+            Dim under As New Label With {.Location = New Point(0, 40)}
+            f.Controls.Add(under)
+            fader.CrossFade(under)
+            fader.FadeIn()
+            Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.PAUSE, 5000))
+            Assert.False(under.Visible)
+            fader.FadeOut()
+            Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.IDLE, 5000))
+            Assert.True(under.Visible)
         End Using
-        Assert.Equal({"started False", "paused False", "finished False", "started False", "paused False", "finished False"}, got)
+        Assert.Equal({"started False", "paused False", "finished False", "started False", "paused False", "finished False",
+                      "started True", "paused True", "finished True"}, got)
     End Sub
 
     Public Class ColorItem
@@ -132,6 +143,7 @@ Public Class ControlsTests
         Dim got As New List(Of Integer)
         AddHandler c.CheckedChanged, Sub(s, n) got.Add(n)
         Using f As Form = Host(c)
+            Assert.Equal(1, c.Schema)
             Click(Part(c, "Schema3"))
             c.Schema = 2
         End Using
@@ -146,7 +158,7 @@ Public Class ControlsTests
         AddHandler c.CheckedChanged, Sub(s, n) got.Add(n)
         Using f As Form = Host(c)
             c.NumberOfSchemas = 8
-            Assert.Equal(8 * 26 - 2, c.Width)
+            Assert.Equal(CType(Part(c, "Schema8"), Control).Right, c.Width)
             Click(Part(c, "Schema6"))
             c.NumberOfSchemas = 7
             Assert.Equal(6, c.Schema)
@@ -154,6 +166,8 @@ Public Class ControlsTests
             Assert.Equal(1, c.Schema)
             Assert.True(Part(c, "Schema1").Checked)
             c.Schema = 3
+            Assert.Equal(Color.White, Part(c, "Schema3").ForeColor)
+            Assert.Equal(Color.Gray, Part(c, "Schema1").ForeColor)
         End Using
         Assert.Equal({6, 1, 3}, got)
     End Sub
@@ -184,9 +198,11 @@ Public Class ControlsTests
 
     Private Sub CheckPrecision(ByVal c As UserControl, ByVal got As List(Of Integer))
         Using f As Form = Host(c)
+            Assert.Equal(-1, CType(c, Object).Precision)
             Click(Part(c, "pre3"))
             Assert.Equal(3, CType(c, Object).Precision)
-            Assert.Equal(3, got.Last())
+            ' Once for the button losing the check, once for the one gaining it.
+            Assert.Equal({-1, 3}, got)
             CType(c, Object).Precision = -1
             Assert.True(Part(c, "preoff").Checked)
             Assert.Equal(-1, got.Last())
@@ -212,8 +228,11 @@ Public Class ControlsTests
             s.R = 10
             s.G = 20
             s.B = 30
-            s.Alpha = 255
             Assert.Equal(Color.FromArgb(255, 10, 20, 30), got.Last())
+            s.Alpha = 100
+            Assert.Equal("100", Part(s, "aValue").Text)
+            Assert.Equal(100, Part(s, "pAlpha").BackColor.A)
+            s.Alpha = 255
             Dim h = s.Height, w = s.Width
             s.ShowAlpha = Not s.ShowAlpha
             s.ShowValues = Not s.ShowValues
@@ -227,15 +246,20 @@ Public Class ControlsTests
             Fire(editor, "OnKeyDown", New KeyEventArgs(Keys.Enter))
             Assert.False(editor.Visible)
             Assert.Equal(200, s.G)
-            Assert.Equal(Color.FromArgb(255, 10, 200, 30), got.Last())
+            s.R = 5
+            Assert.Equal(Color.FromArgb(255, 5, 200, 30), got.Last())
             For Each key In {Keys.Enter, Keys.Escape}
                 Fire(Part(s, "gValue"), "OnDoubleClick", EventArgs.Empty)
                 editor.Text = If(key = Keys.Enter, "256", "7")
                 Fire(editor, "OnKeyDown", New KeyEventArgs(key))
                 Assert.Equal(200, s.G)
             Next
-            ' Clicking the swatch opens the colour dialog.
-            Assert.NotNull(Answering(DialogResult.Cancel, Sub() Click(Part(s, "colRGB"))))
+            ' Clicking the swatch opens the colour dialog; a colour taken with OK moves the sliders.
+            Dim dialog As ColorDialog = s.GetType().GetProperty("m_ColDialog", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s)
+            Assert.NotNull(Answering(DialogResult.OK, Sub() Click(Part(s, "colRGB")), Sub() dialog.Color = Color.FromArgb(1, 2, 3)))
+            Assert.Equal(2, Part(s, "HScrollG").Value)
+            s.B = 40
+            Assert.Equal(Color.FromArgb(255, 1, 2, 40), got.Last())
         End Using
     End Sub
 End Class

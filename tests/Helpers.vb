@@ -36,14 +36,16 @@ Module Helpers
         Application.DoEvents()
     End Sub
 
-    ' Runs action, answering each modal dialog it opens with result; returns the last dialog answered.
-    Function Answering(ByVal result As DialogResult, ByVal action As Action) As Form
+    ' Runs action, answering each modal dialog it opens with result, after running choose if given;
+    ' returns the last dialog answered.
+    Function Answering(ByVal result As DialogResult, ByVal action As Action, Optional ByVal choose As Action = Nothing) As Form
         Dim answered As Form = Nothing
         Dim answer As New Timer With {.Interval = 200}
         AddHandler answer.Tick, Sub()
                                     For Each d As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                         If d.Modal Then
                                             answered = d
+                                            If choose IsNot Nothing Then choose()
                                             d.DialogResult = result
                                         End If
                                     Next
