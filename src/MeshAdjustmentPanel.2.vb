@@ -252,8 +252,10 @@ Partial Public Class MeshAdjustmentPanel
             rippler.RippleSettings.Shift = Me.txtAdjRippleShift.Text
             rippler.RippleSettings.Axis = i
             rippler.RippleMesh()
+        Else
+            NoTransformerInterfaceError(3, "RippleMesh")
         End If
-        If sender IsNot Nothing Then sender.enabled = True
+        AfterAnyAdjustment(sender)
 
     End Sub
 #End Region

@@ -18,10 +18,19 @@ Partial Public Class MeshAdjustmentPanel
 
     Public Sub EnableButtons()
         Dim i As Integer
-        ' Every button in m_ButtonList is enabled, whatever its inputs' error state.
+        ' Every button in m_ButtonList is enabled, then the error check of each group of inputs
+        ' disables again the buttons whose inputs are in error.
         For i = 0 To m_ButtonList.Count - 1
             m_ButtonList.Item(i).Enabled = True
         Next
+        AdjObjErrStatusChanged(scaleo, scaleo.isError)
+        AdjObjErrStatusChanged(rotate, rotate.isError)
+        AdjObjErrStatusChanged(shift, shift.isError)
+        AdjObjErrStatusChanged(cshift, cshift.isError)
+        AdjObjErrStatusChanged(txtAdjRippleShift, txtAdjRippleShift.isError)
+        AdjObjErrStatusChanged(ScaleRotationAmount, ScaleRotationAmount.isError)
+        AdjObjErrStatusChanged(ArbRotateAmount, ArbRotateAmount.isError)
+        AdjObjErrStatusChanged(Matrix1a, Matrix1a.isError)
         m_ButtonsDisabled = False
     End Sub
 
@@ -36,6 +45,7 @@ Partial Public Class MeshAdjustmentPanel
     End Sub
 
     Private Sub ModeChange(ByVal sender As Object, ByVal bChecked As Boolean) Handles bSingleTransform.CheckedChanged
+        m_SingleTransformMode = bChecked
         If bChecked = True Then
             pButtons1.Visible = False
             pButtons2.Visible = False
@@ -283,11 +293,11 @@ Public Function GetAdjustmentSettings(ByRef sett As IMeshAdjustmentSettings) As 
         sett.RotateAxis.X = ArbRotateAxis.X
         sett.RotateAxis.Y = ArbRotateAxis.Y
         sett.RotateAxis.Z = ArbRotateAxis.Z
-        sett.RotateAngle = ArbRotateAmount.Text
+        sett.RotateAngle = Val(ArbRotateAmount.Text)
         sett.ScaleOrientation.X = ScaleRotationAxis.X
         sett.ScaleOrientation.Y = ScaleRotationAxis.Y
         sett.ScaleOrientation.Z = ScaleRotationAxis.Z
-        sett.ScaleOrientationAngle = ScaleRotationAmount.Text
+        sett.ScaleOrientationAngle = Val(ScaleRotationAmount.Text)
         sett.Scale.X = ScaleRotationScale.X
         sett.Scale.Y = ScaleRotationScale.Y
         sett.Scale.Z = ScaleRotationScale.Z

@@ -4,9 +4,10 @@ Partial Public Class MeshAdjustmentPanel
 #Region " Variables "
 
     ''' <summary>
-    ''' True once the running transformation has ended; TransError acts only while it is False.
+    ''' True while no transformation runs, so the first start gets through; TransError acts only
+    ''' while it is False.
     ''' </summary>
-    Private TransformationCompleted As Boolean ' This is used to see if an error occured or not.
+    Private TransformationCompleted As Boolean = True ' This is used to see if an error occured or not.
 
     Private m_HelpKeyword As String = ""
     Private m_HelpNamespace As String = ""

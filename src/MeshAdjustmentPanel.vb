@@ -42,6 +42,7 @@ Partial Public Class MeshAdjustmentPanel
             If Me.m_HelpNamespace <> Value Then
                 Me.m_HelpNamespace = Value
                 Me.HelpProvider1.HelpNamespace = Value
+                btnAdjObjHelp.Visible = Me.m_HelpKeyword <> "" And Me.m_HelpNamespace <> ""
             End If
         End Set
     End Property

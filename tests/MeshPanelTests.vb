@@ -68,6 +68,8 @@ Public Class MeshPanelTests
         panel.SingleTransformMode = False
         Press("btnFlipX")
         Assert.Equal({-2.0, 0, 0}, Point(1))
+        ' The panel's own pair around the mesh's pair, from the first operation on.
+        Assert.Equal({"started", "started", "completed", "completed"}, events)
         Press("btnCenterAll")
         Assert.Equal({4.5, -4.5, -4.5}, Point(0))
         Part(Part(panel, "shift"), "txtValue1").Text = "-4.5"
@@ -102,6 +104,12 @@ Public Class MeshPanelTests
         panel.SingleTransformMode = False
         Press("btnFlipX")
         Assert.Equal({"started", "error: Unable to Perform Transformation because the Transformer Object is set to Nothing.", "completed"}, events)
+        events.Clear()
+        Click(Part(panel, "imgAdjEffectTabRipple"))
+        Press("btnAdjRipple")
+        Assert.Equal({"started", "error: Unable to Perform Transformation because the RippleMesh Object is set to Nothing.", "completed"}, events)
+        Assert.Equal(Cursors.Default, form.Cursor)
+        Assert.True(Part(panel, "btnFlipX").Enabled)
     End Sub
 
     <Fact>
@@ -120,6 +128,11 @@ Public Class MeshPanelTests
         Click(Part(panel, "lenabled2"))
         Press("btnTransform")
         Assert.Equal({-1.0, 6, 0}, Point(2))
+        ' A shift typed back to 0 is not applied again.
+        Part(Part(panel, "shift"), "txtValue1").Text = "0"
+        Part(Part(panel, "shift"), "txtValue2").Text = "0"
+        Press("btnTransform")
+        Assert.Equal({1.0, 1.5, 0}, Point(2))
     End Sub
 
     <Fact>
@@ -132,6 +145,7 @@ Public Class MeshPanelTests
         Part(panel, "txtAdjRippleAmplitude").Text = "2"
         Press("btnAdjRipple")
         Assert.Equal({2.0, 2, 0}, Point(1))
+        Assert.Equal(Cursors.Default, form.Cursor)
         Click(Part(panel, "imgAdjEffectTabArbRot"))
         Part(Part(panel, "ArbRotateAxis"), "txtValue3").Text = "1"
         Part(panel, "ArbRotateAmount").Text = CStr(Math.PI / 2)
@@ -177,6 +191,18 @@ Public Class MeshPanelTests
         Assert.False(Part(panel, "btnAdjRipple").Enabled)
         Part(panel, "txtAdjRippleWaveLength").Text = "10"
         Assert.True(Part(panel, "btnAdjRipple").Enabled)
+        ' An operation leaves the buttons of inputs in error disabled, and a letter in one tab's
+        ' amount does not stop the other buttons.
+        panel.SingleTransformMode = False
+        x.Text = "0"
+        Part(panel, "ArbRotateAmount").Text = "a"
+        Part(panel, "ScaleRotationAmount").Text = "b"
+        Press("btnFlipX")
+        Assert.Equal({-2.0, 0, 0}, Point(1))
+        Assert.False(Part(panel, "btnScale").Enabled)
+        Assert.False(Part(panel, "btnArbRotate").Enabled)
+        Assert.False(Part(panel, "btnScaleRotate").Enabled)
+        Assert.True(Part(panel, "btnShift").Enabled)
     End Sub
 
     <Fact>
@@ -187,8 +213,12 @@ Public Class MeshPanelTests
         Assert.False(Part(panel, "btnTransform").Visible)
         panel.SingleTransformMode = True
         Assert.False(Part(panel, "pButtons1").Visible)
-        panel.HelpNamespace = "help.chm"
+        Click(Part(Part(panel, "bSingleTransform"), "swOnOff"))
+        Assert.False(panel.SingleTransformMode)
+        panel.SingleTransformMode = True
+        Assert.False(Part(panel, "pButtons1").Visible)
         panel.HelpKeyword = "mesh"
+        panel.HelpNamespace = "help.chm"
         Assert.True(Part(panel, "btnAdjObjHelp").Visible)
         panel.PanelHeight = 200
         Assert.Equal(200, panel.Height)

@@ -21,12 +21,21 @@ Public Class MatrixBuilder
     Public Function BuildMatrix(ByVal a As IVectrix, ByVal b As IVectrix, ByVal c As IVectrix, ByVal d As IVectrix) As IMatrix Implements IMatrixBuilder.BuildMatrix
         Return New Matrix(CType(a, Vectrix), CType(b, Vectrix), CType(c, Vectrix), CType(d, Vectrix))
     End Function
-    ''' <summary>Moves the centre to the origin, then scales, rotates and translates.</summary>
+    ''' <summary>
+    ''' Moves the centre to the origin, then scales, rotates and translates; then clears what it
+    ''' holds, so each Build starts from nothing.
+    ''' </summary>
     Public Function Build() As IMatrix Implements IMatrixBuilder.Build
         Dim m = MeshMath.Translation(-Center.X, -Center.Y, -Center.Z)
         m = MeshMath.Mul(MeshMath.Scaling(Scale.X, Scale.Y, Scale.Z), m)
         m = MeshMath.Mul(MeshMath.Rotation(RotateX, RotateY, RotateZ), m)
         m = MeshMath.Mul(MeshMath.Translation(Translate.X, Translate.Y, Translate.Z), m)
+        Center = New Vector
+        Scale = New Vector(1, 1, 1)
+        Translate = New Vector
+        RotateX = 0
+        RotateY = 0
+        RotateZ = 0
         Return MeshMath.ToMatrix(m)
     End Function
 End Class
