@@ -218,9 +218,6 @@ Partial Public Class RGBColorSlider
                 R = m_ColDialog.Color.R
                 G = m_ColDialog.Color.G
                 B = m_ColDialog.Color.B
-                UpdateColors()
-                UpdateToolTips()
-                RaiseEvent ColorChanged(Me, ColorResult)
             End If
         End If
     End Sub
@@ -311,9 +308,6 @@ Partial Public Class RGBColorSlider
                             Case "avalue"
                                 Alpha = CInt(txtInput.Text)
                         End Select
-                        UpdateColors()
-                        UpdateToolTips()
-                        RaiseEvent ColorChanged(Me, ColorResult)
                     End If
                 End If
             End If
