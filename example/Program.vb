@@ -29,7 +29,7 @@ Module Program
     <STAThread()>
     Sub Main(ByVal args() As String)
         Application.EnableVisualStyles()
-        Dim f As New Form With {.Text = "MyControls example", .Size = New Size(1120, 980)}
+        Dim f As New Form With {.Text = "MyControls example", .Size = New Size(1120, 980), .AutoScroll = True}
 
         Dim glabel = Place(f, New GLabel With {.Text = "GLabel", .Size = New Size(200, 30), .BeginColor = Color.White, .EndColor = Color.SteelBlue}, "GLabel1", 10, 10)
         Dim grp = Place(f, New GrpBox With {.Text = "GrpBox", .Size = New Size(200, 70)}, "GrpBox1", 10, 50)
