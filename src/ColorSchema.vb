@@ -57,7 +57,7 @@ Public Class ColorSchema
 		End RemoveHandler
 
 		RaiseEvent(ByVal myself As Object, ByVal SelectedSchema As Integer)
-			For Each handler As CheckChange In eventshandlers
+			For Each handler As CheckChange In eventshandlers.ToArray()
 				' Always passes this control as sender, whatever is given for myself.
 				handler.Invoke(Me, SelectedSchema)
 			Next

@@ -64,7 +64,7 @@ Public Class ColorSchemaSmall
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal SelectedSchema As Integer)
             Dim evh As CheckChange
-            For Each evh In eventshandlers
+            For Each evh In eventshandlers.ToArray()
                 ' Handlers always receive this control, not the myself argument, and run in
                 ' subscription order. An exception in one stops the rest.
                 evh(Me, [SelectedSchema])

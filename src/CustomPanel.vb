@@ -29,7 +29,7 @@ Public Class CustomPanel
             eventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal Tag As String)
-            For Each handler As TagChange In eventshandlers
+            For Each handler As TagChange In eventshandlers.ToArray()
                 handler.Invoke(Me, Tag)
             Next
         End RaiseEvent

@@ -30,7 +30,7 @@ Public Class FadingLabel
             FaderStarteventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal CrossFade As Boolean)
-            For Each handler As FaderStart In FaderStarteventshandlers
+            For Each handler As FaderStart In FaderStarteventshandlers.ToArray()
                 handler.Invoke(Me, CrossFade)
             Next
         End RaiseEvent
@@ -44,7 +44,7 @@ Public Class FadingLabel
             FaderFinisheventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal CrossFade As Boolean)
-            For Each handler As FaderFinish In FaderFinisheventshandlers
+            For Each handler As FaderFinish In FaderFinisheventshandlers.ToArray()
                 handler.Invoke(Me, CrossFade)
             Next
         End RaiseEvent
@@ -58,7 +58,7 @@ Public Class FadingLabel
             FaderPauseeventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal CrossFade As Boolean)
-            For Each handler As FaderPause In FaderPauseeventshandlers
+            For Each handler As FaderPause In FaderPauseeventshandlers.ToArray()
                 handler.Invoke(Me, CrossFade)
             Next
         End RaiseEvent
@@ -72,7 +72,7 @@ Public Class FadingLabel
             FaderContinueeventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal CrossFade As Boolean)
-            For Each handler As FaderContinue In FaderContinueeventshandlers
+            For Each handler As FaderContinue In FaderContinueeventshandlers.ToArray()
                 handler.Invoke(Me, CrossFade)
             Next
         End RaiseEvent
@@ -299,9 +299,10 @@ Public Class FadingLabel
         pos_rect = DisplayRectangle
         p = Me.Parent.PointToScreen(Me.Location)
 
-        Dim sf As New StringFormat
-        sf.Trimming = StringTrimming.EllipsisPath
-        e.Graphics.DrawString(RenderText, myFont, New SolidBrush(Me.ForeColor), rectangle, sf)
+        Using sf As New StringFormat, brush As New SolidBrush(Me.ForeColor)
+            sf.Trimming = StringTrimming.EllipsisPath
+            e.Graphics.DrawString(RenderText, myFont, brush, rectangle, sf)
+        End Using
     End Sub
     Private Sub fadetimer(ByVal sender As Object, ByVal e As System.EventArgs)
         Select Case Status
@@ -341,6 +342,10 @@ Public Class FadingLabel
                     m_Form.Opacity = 0
                     m_Form.Visible = False
                     m_Form.Close()
+                    m_Form.BackgroundImage.Dispose()
+                    ' Close disposed the overlay, so FadeIn and FadeOut do nothing until the next
+                    ' Fade or CrossFade builds a new one.
+                    m_Form = Nothing
                     If Me.m_CrossFade Then
                         ' Cross-fade end: the real under object is shown again and its snapshot
                         ' form closed.
@@ -433,6 +438,7 @@ Public Class FadingLabel
     Private Sub InitForm()
         If (m_Form IsNot Nothing) Then
             RemoveHandler m_Form.Load, AddressOf Me.FormLoading
+            m_Form.BackgroundImage.Dispose()
             m_Form.Dispose()
             m_Form = Nothing
         End If
@@ -544,14 +550,17 @@ Public Class FadingLabel
         Private Sub ExtendedDraw(e As PaintEventArgs)
             Dim Buffer As Integer = 2
             e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
-            Dim newPath As New GraphicsPath
-            newPath.StartFigure()
-            newPath.AddLine(Buffer, Buffer, Me.Width - 2 * Buffer, Buffer)
-            newPath.AddLine(Me.Width - Buffer, Buffer, Me.Width - Buffer, Me.Height - 2 * Buffer)
-            newPath.AddLine(Me.Width - Buffer, Me.Height - Buffer, Buffer, Me.Height - Buffer)
-            newPath.AddLine(Buffer, Me.Height - Buffer, Buffer, Buffer)
-            newPath.CloseFigure()
-            Region = New System.Drawing.Region(newPath)
+            Using newPath As New GraphicsPath
+                newPath.StartFigure()
+                newPath.AddLine(Buffer, Buffer, Me.Width - 2 * Buffer, Buffer)
+                newPath.AddLine(Me.Width - Buffer, Buffer, Me.Width - Buffer, Me.Height - 2 * Buffer)
+                newPath.AddLine(Me.Width - Buffer, Me.Height - Buffer, Buffer, Me.Height - Buffer)
+                newPath.AddLine(Buffer, Me.Height - Buffer, Buffer, Buffer)
+                newPath.CloseFigure()
+                ' Setting the region repaints the form, so it is set once; the overlay keeps the
+                ' size FormLoading gave it.
+                If Region Is Nothing Then Region = New System.Drawing.Region(newPath)
+            End Using
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)

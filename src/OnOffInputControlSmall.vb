@@ -18,7 +18,7 @@ Partial Public Class OnOffInputControlSmall
             eventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal bChecked As Boolean)
-            For Each handler As CheckChange In eventshandlers
+            For Each handler As CheckChange In eventshandlers.ToArray()
                 handler.Invoke(Me, bChecked)
             Next
         End RaiseEvent

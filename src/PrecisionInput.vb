@@ -75,7 +75,7 @@ Imports System.ComponentModel
         RaiseEvent(ByVal myself As Object)
             ' Runs in subscription order, once per Add, so a handler added twice runs twice.
             ' Adding or removing a handler inside this loop makes the ArrayList enumerator throw.
-            For Each handler As ValueChange In valchangeeventshandlers
+            For Each handler As ValueChange In valchangeeventshandlers.ToArray()
                 handler.Invoke(Me)
             Next
         End RaiseEvent

@@ -64,7 +64,7 @@ Imports System.ComponentModel
         RaiseEvent(ByVal myself As Object)
             ' Handlers run in the order they were added. The list allows duplicates, so adding the
             ' same handler twice makes it run twice.
-            For Each handler As ValueChange In valchangeeventshandlers
+            For Each handler As ValueChange In valchangeeventshandlers.ToArray()
                 ' Listeners always receive this control, not the argument passed to RaiseEvent.
                 handler.Invoke(Me)
             Next

@@ -262,7 +262,7 @@ Partial Public Class RGBColorSlider
             eventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal Col As System.Drawing.Color)
-            For Each handler As ColorChange In eventshandlers
+            For Each handler As ColorChange In eventshandlers.ToArray()
                 handler.Invoke(Me, Col)
             Next
         End RaiseEvent

@@ -114,7 +114,7 @@ Partial Public Class TextInputbox
             ' Handlers run in the order they were added, and Me is always passed as the
             ' sender. A handler must not add or remove ErrorStatusChanged handlers while the
             ' event is being raised, because that changes the list during enumeration.
-            For Each handler As ErrorValue In eventshandlers
+            For Each handler As ErrorValue In eventshandlers.ToArray()
                 handler.Invoke(Me, bError)
             Next
         End RaiseEvent
@@ -131,7 +131,7 @@ Partial Public Class TextInputbox
             ValueChangeeventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal e As EventArgs)
-            For Each handler As ValueChange In ValueChangeeventshandlers
+            For Each handler As ValueChange In ValueChangeeventshandlers.ToArray()
                 ' e is always Nothing, so handlers must not read it.
                 handler.Invoke(Me, Nothing)
             Next

@@ -20,7 +20,7 @@ Partial Public Class ThreeValWithAuto
             eventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal bError As Boolean)
-            For Each handler As ErrorValue In eventshandlers
+            For Each handler As ErrorValue In eventshandlers.ToArray()
                 handler.Invoke(Me, bError)
             Next
         End RaiseEvent

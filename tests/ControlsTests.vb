@@ -57,10 +57,17 @@ Public Class ControlsTests
         Dim fader As New FadingLabel With {.ffText = "Hello", .ffDisplayPause = 50, .ffTransitionStep = 20, .Size = New Size(100, 20)}
         Dim under As New Label With {.Text = "under", .Location = New Point(0, 40)}
         Dim got = FaderEvents(fader)
+        ' A handler may take itself off while it runs.
+        Dim once As FadingLabel.FaderFinish = Nothing
+        once = Sub(s, cross) RemoveHandler fader.FaderFinished, once
+        AddHandler fader.FaderFinished, once
         Using f As Form = Host(fader)
             f.Controls.Add(under)
             fader.Fade()
             Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.IDLE, 5000))
+            ' The finished run's overlay is gone, so FadeIn has nothing to show.
+            fader.FadeIn()
+            Assert.Equal(FadingLabel.FadeFlag.IDLE, fader.ffStatus)
             fader.CrossFade(under)
             Assert.True(PumpUntil(Function() fader.ffStatus = FadingLabel.FadeFlag.IDLE, 5000))
             Assert.True(under.Visible)
