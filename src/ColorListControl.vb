@@ -62,10 +62,12 @@ Option Compare Text
 
 
     Private Sub loading(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        'reset
-        m_ListColors = New List(Of Color)
-        m_ListID = New List(Of Integer)
-        m_List = New List(Of ColorLli)
+        'reset, unless the host already added rows, e.g. in its form's constructor
+        If m_List.Count = 0 Then
+            m_ListColors = New List(Of Color)
+            m_ListID = New List(Of Integer)
+            m_List = New List(Of ColorLli)
+        End If
         Button1.Visible = False
 
         Me.AutoScroll = False
@@ -224,8 +226,8 @@ Option Compare Text
     End Sub
 
     ''' <summary>
-    ''' Labels are taken off the panel and then disposed. The control keeps its size until
-    ''' RenderList is called.
+    ''' Labels are taken off the panel and then disposed with their fonts. The control keeps its
+    ''' size until RenderList is called.
     ''' </summary>
     Public Sub ClearList()
         'reset
@@ -237,6 +239,9 @@ Option Compare Text
                 Panel1.Controls.Remove(m_List(iCount).col)
                 Panel1.Controls.Remove(m_List(iCount).id)
                 Panel1.Controls.Remove(m_List(iCount).rgbstr)
+                ' A label does not dispose the fonts it was given.
+                m_List(iCount).id.Font.Dispose()
+                m_List(iCount).rgbstr.Font.Dispose()
                 m_List(iCount).col.Dispose()
                 m_List(iCount).id.Dispose()
                 m_List(iCount).rgbstr.Dispose()

@@ -142,6 +142,14 @@ Public Class ControlsTests
             Assert.Equal(1, list.Height)
         End Using
         Assert.Equal({"move", "move", "leave"}, got)
+        ' Rows added before the control is shown, as a form's constructor does, are kept.
+        Dim early As New ColorListControl
+        early.AddNew(1, 1, 2, 3)
+        Using f As Form = Host(early)
+            Assert.Equal(1, early.Count)
+            early.ClearList()
+            Assert.Empty(CType(Part(early, "Panel1"), Control).Controls)
+        End Using
     End Sub
 
     <Fact>
