@@ -74,7 +74,9 @@ Public Class ColorSchema
 		AddHandler Me.Schema3.CheckedChanged, AddressOf Schema_CheckedChanged
 		AddHandler Me.Schema4.CheckedChanged, AddressOf Schema_CheckedChanged
 
-		Me.m_ToolTip = New ToolTip
+		' The ToolTip goes into the component list, which the control disposes with itself.
+		components = New System.ComponentModel.Container()
+		Me.m_ToolTip = New ToolTip(components)
 		Me.m_ToolTip.OwnerDraw = True
 		Me.m_ToolTip.AutomaticDelay = 1000
 		Me.m_ToolTip.AutoPopDelay = 2000

@@ -30,7 +30,7 @@ Public Class ColorSchemaSmall
         End Set
     End Property
 
-    <DefaultValue(4), TypeConverterAttribute(GetType(Int32)), Category("Behavior"), Description("Number of Color Schemas available (min = 1, max = 8"), Browsable(True), EditorBrowsable(EditorBrowsableState.Always)> _
+    <DefaultValue(1), TypeConverterAttribute(GetType(Int32)), Category("Behavior"), Description("Number of Color Schemas available (min = 1, max = 8"), Browsable(True), EditorBrowsable(EditorBrowsableState.Always)> _
     Public Property NumberOfSchemas() As Integer
         Get
             Return m_Num
@@ -88,7 +88,10 @@ Public Class ColorSchemaSmall
 
         'tooltips and visual format
         m_List = New List(Of Windows.Forms.RadioButton)
-        m_ToolTip = New ToolTip()
+        ' The ToolTip goes into the component list, which the control disposes with itself.
+        m_ToolTip.Dispose()
+        components = New System.ComponentModel.Container()
+        m_ToolTip = New ToolTip(components)
         m_List.Add(Schema1)
         m_List.Add(Schema2)
         m_List.Add(Schema3)
@@ -130,9 +133,8 @@ Public Class ColorSchemaSmall
             If prpSchema.Tag <> value And value > 0 And value < 9 Then
                 Try
                     ' Checking the button lets Schema_CheckedChanged store the schema, recolour
-                    ' the buttons and raise CheckedChanged. Before Load fills m_List the index
-                    ' throws and is swallowed, so nothing changes.
-                    m_List(value - 1).Checked = True
+                    ' the buttons and raise CheckedChanged, also before Load.
+                    CType(prpSchema.Controls("Schema" & value), RadioButton).Checked = True
                 Catch ex As Exception
 
                 End Try
@@ -158,8 +160,8 @@ Public Class ColorSchemaSmall
                 'yes - update current schema and associated property value
                 prpSchema.Tag = CurVal
                 Dim I As Integer
-                For I = 0 To m_List.Count - 1
-                    m_List(I).ForeColor = Color.Gray
+                For I = 0 To prpSchema.Controls.Count - 1
+                    prpSchema.Controls(I).ForeColor = Color.Gray
                 Next
                 sender.ForeColor = Color.White
 

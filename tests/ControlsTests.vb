@@ -171,7 +171,13 @@ Public Class ControlsTests
         Dim c As New ColorSchemaSmall
         Dim got As New List(Of Integer)
         AddHandler c.CheckedChanged, Sub(s, n) got.Add(n)
+        ' The designer leaves out a count equal to the default, so that default must be the real one.
+        Assert.False(System.ComponentModel.TypeDescriptor.GetProperties(c)("NumberOfSchemas").ShouldSerializeValue(c))
+        ' A schema set before Load, as a form's designer code does, is checked and raised.
+        c.Schema = 2
         Using f As Form = Host(c)
+            Assert.True(Part(c, "Schema2").Checked)
+            Assert.Equal(Color.Gray, Part(c, "Schema1").ForeColor)
             c.NumberOfSchemas = 8
             Assert.Equal(CType(Part(c, "Schema8"), Control).Right, c.Width)
             Click(Part(c, "Schema6"))
@@ -184,7 +190,7 @@ Public Class ControlsTests
             Assert.Equal(Color.White, Part(c, "Schema3").ForeColor)
             Assert.Equal(Color.Gray, Part(c, "Schema1").ForeColor)
         End Using
-        Assert.Equal({6, 1, 3}, got)
+        Assert.Equal({2, 6, 1, 3}, got)
     End Sub
 
     <Fact>
