@@ -13,7 +13,7 @@ Public Class MoveControlButtons
 
     <System.ComponentModel.Browsable(True), _
      System.ComponentModel.Category("Behavior"), _
-     System.ComponentModel.DefaultValue(100), _
+     System.ComponentModel.DefaultValue(90), _
      System.ComponentModel.TypeConverter(GetType(Integer)), _
      System.ComponentModel.EditorBrowsable(ComponentModel.EditorBrowsableState.Always), _
      System.ComponentModel.Description("Initial Timer interval to process an action again, if the user keeps pressing down the button.")> _
@@ -41,7 +41,7 @@ Public Class MoveControlButtons
     End Property
     <System.ComponentModel.Browsable(True), _
      System.ComponentModel.Category("Behavior"), _
-     System.ComponentModel.DefaultValue(1), _
+     System.ComponentModel.DefaultValue(9), _
      System.ComponentModel.TypeConverter(GetType(Integer)), _
      System.ComponentModel.EditorBrowsable(ComponentModel.EditorBrowsableState.Always), _
      System.ComponentModel.Description("The number of regular timer intervals to pass before the timer intervall is being reduced further by the amount specified at TimeDecrement")> _
@@ -55,7 +55,7 @@ Public Class MoveControlButtons
     End Property
     <System.ComponentModel.Browsable(True), _
      System.ComponentModel.Category("Behavior"), _
-     System.ComponentModel.DefaultValue(1), _
+     System.ComponentModel.DefaultValue(5), _
      System.ComponentModel.TypeConverter(GetType(Integer)), _
      System.ComponentModel.EditorBrowsable(ComponentModel.EditorBrowsableState.Always), _
      System.ComponentModel.Description("Minimum Timer intervall where it does not reduce the intervall any further.")> _
@@ -98,6 +98,8 @@ Public Class MoveControlButtons
         Timer1.Interval = m_TimeInit
         m_IntervallCount = 0
         Timer1.Enabled = True
+        ' The press acts at once, so a quick click acts once; holding repeats it from the ticks.
+        RaiseEvent ControlActionEventHandler(Me, m_Action)
         ' Option Compare Text makes these tag comparisons case-insensitive.
         Select Case sender.tag
             Case "plus"
@@ -184,8 +186,7 @@ Public Class MoveControlButtons
     ''' so the minimum of 5 ms is reached after 85 × 9 = 765 ticks.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        ' The action is raised only from ticks, so the first action arrives TimeInit milliseconds
-        ' after the press, not at the press itself.
+        ' The first repeat arrives TimeInit milliseconds after the press.
         RaiseEvent ControlActionEventHandler(Me, m_Action)
         m_IntervallCount += 1
         ' This is an equality test, so a TimeDecIntervall of zero or less never matches and the

@@ -214,7 +214,17 @@ Public Class ControlsTests
             PumpUntil(Function() False, 200)
             Assert.Equal(n, got.Count)
             Assert.All(got, Sub(a) Assert.Equal(CStr(up.Tag), a))
+            ' A click released before the first tick still acts once.
+            got.Clear()
+            Fire(up, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Fire(up, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Assert.Equal({CStr(up.Tag)}, got)
         End Using
+        ' The designer leaves out values equal to the declared defaults, so those must be the real ones.
+        Dim fresh As New MoveControlButtons
+        For Each name In {"TimeInit", "TimeDecrement", "TimeDecIntervall", "TimeMin"}
+            Assert.False(System.ComponentModel.TypeDescriptor.GetProperties(fresh)(name).ShouldSerializeValue(fresh), name)
+        Next
     End Sub
 
     Private Sub CheckPrecision(ByVal c As UserControl, ByVal got As List(Of Integer))
