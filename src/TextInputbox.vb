@@ -376,15 +376,16 @@ Partial Public Class TextInputbox
         Me.m_Autovalidate = False
         ' Indexed by the DataTypes value; see the datatype setter. As examples, pattern 0
         ' accepts "-1.5", "+.5" and "3."; pattern 4 accepts whole numbers from 0 to 359;
-        ' pattern 5 accepts 0 to 255; pattern 6 accepts "1", "1.00", "0.25" and ".5".
-        Me.m_RegExVerify = New String() {"^(([+|-]?\d+(\.\d*)?)|([+|-]?(\d*\.)?\d+))$", _
+        ' pattern 5 accepts 0 to 255; pattern 6 accepts "1", "1.00", "0.25" and ".5"; pattern 7
+        ' accepts whole numbers from 0 to 100.
+        Me.m_RegExVerify = New String() {"^(([+-]?\d+(\.\d*)?)|([+-]?(\d*\.)?\d+))$", _
                                         "^((\d+(\.\d*)?)|((\d*\.)?\d+))$", _
                                         "^[-+]?\b\d+\b$", _
                                         "^(?<!\S)\d+(?!\S)$", _
                                         "^((3[0-5][0-9])|(2[0-9][0-9])|(1[0-9][0-9])|([0-9][0-9])|([0-9]))$", _
                                         "^((2[5][0-5])|(2[0-4][0-9])|(1[0-9][0-9])|(1[0-9][0-9])|([0-9][0-9])|([0-9]))$", _
                                         "^((1)|(1\.0+)|(((0\.)|(\.))\d*))$", _
-                                        "^((100)|(1[0-9][0-9])|([0-9][0-9])|([0-9]))$", _
+                                        "^((100)|([0-9][0-9])|([0-9]))$", _
                                         "^[^/?*<>|]+$", _
                                         "^[^/?*<>|]+$", _
                                         "^[^/?*<>|]+$", _

@@ -7,7 +7,7 @@ Public Class StructuresTests
         Dim m As New Matrix()
         Assert.Equal(" 1 0 0 0, 0 1 0 0, 0 0 1 0, 0 0 0 1", m.ToString())
         Dim other As New Matrix(New Vectrix(2, 0, 0, 5))
-        m.FromString(other.ToString().Replace(", ", ",").Trim())
+        m.FromString(other.ToString())
         Assert.Equal(other.ToString(), m.ToString())
         m.FromString("1 2 3 4,5 6 7 8,9 10 11 12")
         Assert.Equal(other.ToString(), m.ToString())

@@ -80,6 +80,8 @@ Public Class TextInputboxTests
             Assert.False(accepts(Globals.DataTypes.SignedInteger16, "360"))
             Assert.True(accepts(Globals.DataTypes.SingleFloat, "0.25"))
             Assert.False(accepts(Globals.DataTypes.SignedByte, "200"))
+            Assert.False(accepts(Globals.DataTypes.SignedByte, "150"))
+            Assert.True(accepts(Globals.DataTypes.SignedByte, "100"))
             Assert.False(accepts(Globals.DataTypes.VelociraptorFileSave, "a|b"))
             Assert.Equal(TypeCode.String, b.BaseType)
             Assert.True(accepts(Globals.DataTypes.ObjectType, "anything"))

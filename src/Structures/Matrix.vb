@@ -117,13 +117,14 @@ Namespace Structures
         End Function
 
         ''' <summary>
-        ''' Fields are read at indexes 0 to 3 of a single-space split of each row, so each row must
-        ''' start directly with its first number, as in "1 0 0 0,0 1 0 0,0 0 1 0,0 0 0 1". Tokens
+        ''' Fields are read at indexes 0 to 3 of a single-space split of each row. Rows are separated
+        ''' by a comma, or by a comma and a space as ToString writes them, and a leading space is
+        ''' dropped, so "1 0 0 0,0 1 0 0,0 0 1 0,0 0 0 1" and ToString's text both read back. Tokens
         ''' after the fourth are ignored.
         ''' </summary>
         Public Sub FromString(ByVal str As String)
             Dim splitstr() As String
-            splitstr = Split(str, ",", , CompareMethod.Text)
+            splitstr = Split(Replace(Trim(str), ", ", ","), ",", , CompareMethod.Text)
             ' Input that does not have exactly four comma-separated rows leaves the matrix
             ' unchanged.
             If splitstr.Length = 4 Then
