@@ -431,13 +431,13 @@ Partial Public Class MeshAdjustmentPanel
             lEnabledTransVal(sender.tag) = False
             ' While a section is off its label is shown and brought to the front; while it is on
             ' the label is hidden and disabled.
-            lEnabledTransPic(sender.tag).Image = tinycheckon.Image
+            lEnabledTransPic(sender.tag).Image = tinycheckoff.Image
             lEnabledTransLab(sender.tag).Visible = True
             lEnabledTransLab(sender.tag).Enabled = True
             lEnabledTransLab(sender.tag).BringToFront()
         Else
             lEnabledTransVal(sender.tag) = True
-            lEnabledTransPic(sender.tag).Image = tinycheckoff.Image
+            lEnabledTransPic(sender.tag).Image = tinycheckon.Image
             lEnabledTransLab(sender.tag).Visible = False
             lEnabledTransLab(sender.tag).Enabled = False
         End If

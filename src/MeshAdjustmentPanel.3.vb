@@ -283,6 +283,11 @@ Public Function GetAdjustmentSettings(ByRef sett As IMeshAdjustmentSettings) As 
         sett.RotateZ = rotate.ZAngle
         sett.RotateY = rotate.YAngle
         sett.RotateX = rotate.XAngle
+        ' The one Scale serves both scale inputs: the scale-rotation values go in first, so the main
+        ' scale's values are the ones kept.
+        sett.Scale.X = ScaleRotationScale.X
+        sett.Scale.Y = ScaleRotationScale.Y
+        sett.Scale.Z = ScaleRotationScale.Z
         sett.Scale.Z = scaleo.Z
         sett.Scale.Y = scaleo.Y
         sett.Scale.X = scaleo.X
@@ -298,9 +303,6 @@ Public Function GetAdjustmentSettings(ByRef sett As IMeshAdjustmentSettings) As 
         sett.ScaleOrientation.Y = ScaleRotationAxis.Y
         sett.ScaleOrientation.Z = ScaleRotationAxis.Z
         sett.ScaleOrientationAngle = Val(ScaleRotationAmount.Text)
-        sett.Scale.X = ScaleRotationScale.X
-        sett.Scale.Y = ScaleRotationScale.Y
-        sett.Scale.Z = ScaleRotationScale.Z
         Return sett
     End Function
 

@@ -375,7 +375,7 @@ Partial Public Class MeshAdjustmentPanel
                 ' entry in the parallel lists.
                 pPic.Tag = ctr
                 pPic.BackColor = Color.Transparent
-                pPic.Image = Me.tinycheckoff.Image
+                pPic.Image = Me.tinycheckon.Image
                 pPic.Top = pY
                 pPic.Left = 15
                 pPic.Cursor = System.Windows.Forms.Cursors.Hand

@@ -118,7 +118,10 @@ Public Class MeshPanelTests
         Click(Part(Part(panel, "bFlipX"), "swOnOff"))
         Part(Part(panel, "shift"), "txtValue1").Text = "1"
         Part(Part(panel, "shift"), "txtValue2").Text = "5"
+        ' Each section starts enabled and its picture shows it checked until it is clicked off.
+        Assert.Same(Part(panel, "tinycheckon").Image, Part(panel, "lenabled2").Image)
         Click(Part(panel, "lenabled2"))
+        Assert.Same(Part(panel, "tinycheckoff").Image, Part(panel, "lenabled2").Image)
         Part(panel, "aprecision").Precision = 1
         Part(Part(panel, "scaleo"), "txtValue2").Text = "0.25"
         Press("btnTransform")
@@ -226,6 +229,9 @@ Public Class MeshPanelTests
         Part(Part(panel, "cshift"), "txtValue2").Text = "7"
         panel.GetCloneSettings(sett)
         Assert.Equal(7.0, sett.CloneOffset.Y)
+        ' The main scale is kept in the adjustment settings.
+        Part(Part(panel, "scaleo"), "txtValue1").Text = "3"
+        Assert.Equal(3.0, panel.GetAdjustmentSettings(New ObjMesh.MeshAdjustmentSettings).Scale.X)
         ' A new mesh has nothing to undo: its error passes through to the panel.
         Part(Part(panel, "shift"), "txtValue1").Text = "1"
         Press("btnTransform")
