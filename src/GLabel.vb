@@ -16,6 +16,7 @@ Public Class GLabel
         End Get
         Set(ByVal Value As Color)
             cRight = Value
+            Invalidate()
         End Set
     End Property
     Property EndColor() As Color
@@ -24,6 +25,7 @@ Public Class GLabel
         End Get
         Set(ByVal Value As Color)
             cLeft = Value
+            Invalidate()
         End Set
     End Property
 #End Region
@@ -56,6 +58,11 @@ Public Class GLabel
         e.Graphics.FillRectangle(hbrush, RToL)
         e.Graphics.FillRectangle(hbrush2, RToR)
         e.Graphics.FillRectangle(hbrush2, RtoB)
+        lgbrush.Dispose()
+        hbrush.Dispose()
+        hbrush2.Dispose()
+        sbrush.Dispose()
+        format.Dispose()
     End Sub
 
 
