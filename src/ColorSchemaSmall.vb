@@ -88,8 +88,8 @@ Public Class ColorSchemaSmall
 
         'tooltips and visual format
         m_List = New List(Of Windows.Forms.RadioButton)
-        ' The ToolTip goes into the component list, which the control disposes with itself.
         m_ToolTip.Dispose()
+        ' The ToolTip goes into the component list, which the control disposes with itself.
         components = New System.ComponentModel.Container()
         m_ToolTip = New ToolTip(components)
         m_List.Add(Schema1)

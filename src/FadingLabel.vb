@@ -550,17 +550,19 @@ Public Class FadingLabel
         Private Sub ExtendedDraw(e As PaintEventArgs)
             Dim Buffer As Integer = 2
             e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
-            Using newPath As New GraphicsPath
-                newPath.StartFigure()
-                newPath.AddLine(Buffer, Buffer, Me.Width - 2 * Buffer, Buffer)
-                newPath.AddLine(Me.Width - Buffer, Buffer, Me.Width - Buffer, Me.Height - 2 * Buffer)
-                newPath.AddLine(Me.Width - Buffer, Me.Height - Buffer, Buffer, Me.Height - Buffer)
-                newPath.AddLine(Buffer, Me.Height - Buffer, Buffer, Buffer)
-                newPath.CloseFigure()
-                ' Setting the region repaints the form, so it is set once; the overlay keeps the
-                ' size FormLoading gave it.
-                If Region Is Nothing Then Region = New System.Drawing.Region(newPath)
-            End Using
+            ' Setting the region repaints the form, so it is set once; the overlay keeps the size
+            ' FormLoading gave it.
+            If Region Is Nothing Then
+                Using newPath As New GraphicsPath
+                    newPath.StartFigure()
+                    newPath.AddLine(Buffer, Buffer, Me.Width - 2 * Buffer, Buffer)
+                    newPath.AddLine(Me.Width - Buffer, Buffer, Me.Width - Buffer, Me.Height - 2 * Buffer)
+                    newPath.AddLine(Me.Width - Buffer, Me.Height - Buffer, Buffer, Me.Height - Buffer)
+                    newPath.AddLine(Buffer, Me.Height - Buffer, Buffer, Buffer)
+                    newPath.CloseFigure()
+                    Region = New System.Drawing.Region(newPath)
+                End Using
+            End If
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
