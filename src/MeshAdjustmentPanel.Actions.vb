@@ -17,7 +17,6 @@ Partial Public Class MeshAdjustmentPanel
         ' Raise the TransformationStarted event 
         Dim e As New VOBJLibInterfaces.StartEventArgs
 
-        Dim stype As Object
         If sender IsNot Nothing Then
             Dim i, n As Integer
             n = m_ButtonList.Count - 1
@@ -27,11 +26,10 @@ Partial Public Class MeshAdjustmentPanel
                 If m_ButtonList.Item(i).Name = (sender.name) Then
                     e.Add("AttributeTypes", GetType(String), m_ButtonList.Item(i).Tag)
                     ' set the settings we need for this type
-                    stype = m_ButtonList.Item(i).Tag
                     ' The current panel inputs are pushed into the matching settings object before
                     ' the operation runs, so it uses what is on screen. Tags without a case push
                     ' nothing.
-                    Select Case stype
+                    Select Case m_ButtonList.Item(i).Tag
                         Case "MeshClone"
                             If meshCloner IsNot Nothing Then meshCloner.CloneSettings = GetCloneSettings(meshCloner.CloneSettings)
 
@@ -188,7 +186,7 @@ Partial Public Class MeshAdjustmentPanel
     Private Sub FlipCenter_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnFlipX.Click, btnFlipY.Click, btnFlipZ.Click, btnCenterX.Click, btnCenterY.Click, btnCenterZ.Click, btnCenterAll.Click
         ' The button caption is the option key for DoWhat and the tooltip is the log text, so
         ' renaming a caption away from the cases in DoWhat makes the button run nothing.
-        DoWhat(sender.text, ToolTip1.GetToolTip(CType(sender, System.Windows.Forms.Control)), sender)
+        DoWhat(sender.text, ToolTip1.GetToolTip(sender), sender)
     End Sub
 
     Private Sub btnClone_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClone.Click
@@ -239,12 +237,12 @@ Partial Public Class MeshAdjustmentPanel
 
     Private Sub btnAdjRipple_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAdjRipple.Click
         Me.BeforeAnyAdjustment("Ripple Mesh " & " - WaveLength: [i]" & Me.txtAdjRippleWaveLength.Text & "[/i], Amplitude: [i]" & Me.txtAdjRippleAmplitude.Text & "[/i], Shift: [i]" & Me.txtAdjRippleShift.Text & "[/i], Axis: [i]" & Me.lstAdjRippleAxis.Text & "[/i]")
-        Dim i As Integer = 2
-        ' An axis text that matches none of the cases keeps the default of 2, the Y axis.
+        Dim i As Integer = eMeshAxis.eY_Axis
+        ' An axis text that matches none of the cases keeps the default, the Y axis.
         Select Case Me.lstAdjRippleAxis.Text
-            Case "X-Axis" : i = 1
-            Case "Y-Axis" : i = 2
-            Case "Z-Axis" : i = 3
+            Case "X-Axis" : i = eMeshAxis.eX_Axis
+            Case "Y-Axis" : i = eMeshAxis.eY_Axis
+            Case "Z-Axis" : i = eMeshAxis.eZ_Axis
         End Select
         If Me.rippler IsNot Nothing Then
             rippler.RippleSettings.Amplitude = Me.txtAdjRippleAmplitude.Text

@@ -1,7 +1,7 @@
 Option Compare Text
 Option Strict Off
 Option Explicit On
-Imports VObjLibInterfaces
+Imports VOBJLibInterfaces
 Partial Public Class MeshAdjustmentPanel
 	Inherits System.Windows.Forms.UserControl
 
@@ -184,13 +184,11 @@ Partial Public Class MeshAdjustmentPanel
     End Sub
 
     Private Function ColorAdd(ByVal col1 As Color, ByVal col2 As Color) As Color
-        Dim col As Color = Color.FromArgb(ByteValueCheck(CInt(col1.A) + col2.A), ByteValueCheck(CInt(col1.R) + col2.R), ByteValueCheck(CInt(col1.G) + col2.G), ByteValueCheck(CInt(col1.B) + col2.B))
-        Return col
+        Return Color.FromArgb(ByteValueCheck(CInt(col1.A) + col2.A), ByteValueCheck(CInt(col1.R) + col2.R), ByteValueCheck(CInt(col1.G) + col2.G), ByteValueCheck(CInt(col1.B) + col2.B))
     End Function
 
     Private Function ColorSubtract(ByVal col1 As Color, ByVal col2 As Color) As Color
-        Dim col As Color = Color.FromArgb(ByteValueCheck(CInt(col1.A) - col2.A), ByteValueCheck(CInt(col1.R) - col2.R), ByteValueCheck(CInt(col1.G) - col2.G), ByteValueCheck(CInt(col1.B) - col2.B))
-        Return col
+        Return Color.FromArgb(ByteValueCheck(CInt(col1.A) - col2.A), ByteValueCheck(CInt(col1.R) - col2.R), ByteValueCheck(CInt(col1.G) - col2.G), ByteValueCheck(CInt(col1.B) - col2.B))
     End Function
 
     ''' <summary>

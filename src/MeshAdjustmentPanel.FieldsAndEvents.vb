@@ -12,7 +12,7 @@ Partial Public Class MeshAdjustmentPanel
     Private m_HelpKeyword As String = ""
     Private m_HelpNamespace As String = ""
     Private m_Loading As Boolean = False
-    Private m_Loading2 As Boolean = False
+    Private m_Loaded As Boolean = False
     Private m_ButtonList As New List(Of Button)
     ''' <summary>
     ''' The section toggles: created here, not in New(), because the handlers that read them
@@ -57,15 +57,10 @@ Partial Public Class MeshAdjustmentPanel
 
 #Region "Events"
 
-    Public Delegate Sub TransformationStartedEventHandlerEventHandler(ByVal myself As Object, ByVal e As Object)
-    Public Delegate Sub TransformationCompletedEventHandlerEventHandler(ByVal myself As Object, ByVal e As Object)
-    Public Delegate Sub TransformationErrorEventHandlerEventHandler(ByVal myself As Object, ByVal e As Object)
-    Public Delegate Sub ControlLoadedEventHandlerEventHandler(ByVal myself As Object, ByVal e As System.EventArgs)
-
-    Public Event TransformationStartedEventHandler As TransformationStartedEventHandlerEventHandler
-    Public Event TransformationCompletedEventHandler As TransformationCompletedEventHandlerEventHandler
-    Public Event TransformationErrorEventHandler As TransformationErrorEventHandlerEventHandler
-    Public Event ControlLoadedEventHandler As ControlLoadedEventHandlerEventHandler
+    Public Event TransformationStartedEventHandler(ByVal myself As Object, ByVal e As Object)
+    Public Event TransformationCompletedEventHandler(ByVal myself As Object, ByVal e As Object)
+    Public Event TransformationErrorEventHandler(ByVal myself As Object, ByVal e As Object)
+    Public Event ControlLoadedEventHandler(ByVal myself As Object, ByVal e As System.EventArgs)
 
 #End Region
 

@@ -449,7 +449,7 @@ Partial Public Class MeshAdjustmentPanel
                 AddHandler m_ButtonList(ctr).MouseEnter, AddressOf btn_MouseEnter
                 AddHandler m_ButtonList(ctr).MouseLeave, AddressOf btn_MouseLeave
             Next
-            m_Loading2 = False
+            m_Loaded = False
         End If
 
     End Sub
@@ -484,9 +484,9 @@ Partial Public Class MeshAdjustmentPanel
     End Sub
 
     Private Sub MeshAdj_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' m_Loading2 makes the body of Load run at most once per instance.
-        If m_Loading2 = False Then
-            m_Loading2 = True
+        ' m_Loaded makes the body of Load run at most once per instance.
+        If m_Loaded = False Then
+            m_Loaded = True
             ' The clone offset starts at zero on every load.
             cshift.X = 0
             cshift.Y = 0
