@@ -36,8 +36,7 @@ Public Class GLabel
     ''' height 13.
     ''' </summary>
     Protected Overrides Sub OnPaint(ByVal e As System.Windows.Forms.PaintEventArgs)
-        Dim p2 As New Point(0, 0)
-        Dim p1 As Point = p2
+        Dim p1 As New Point(0, 0)
         Dim p3 As New Point(Width, 0)
         Dim lgbrush As New LinearGradientBrush(p1, p3, cLeft, cRight)
         Dim hbrush As New HatchBrush(HatchStyle.Percent90, Color.Gray)
@@ -52,12 +51,12 @@ Public Class GLabel
         ' Three-pixel hatched strips: gray along top and left, black along bottom and right.
         Dim RToP As New Rectangle(0, 0, Width - 3, 3)
         Dim RToL As New Rectangle(0, 0, 3, Height - 3)
-        Dim RToR As New Rectangle(0, Height - 3, Width, 3)
-        Dim RtoB As New Rectangle(Width - 3, 0, 3, Height)
+        Dim RToB As New Rectangle(0, Height - 3, Width, 3)
+        Dim RToR As New Rectangle(Width - 3, 0, 3, Height)
         e.Graphics.FillRectangle(hbrush, RToP)
         e.Graphics.FillRectangle(hbrush, RToL)
+        e.Graphics.FillRectangle(hbrush2, RToB)
         e.Graphics.FillRectangle(hbrush2, RToR)
-        e.Graphics.FillRectangle(hbrush2, RtoB)
         lgbrush.Dispose()
         hbrush.Dispose()
         hbrush2.Dispose()
