@@ -106,9 +106,7 @@ Namespace Structures
         ''' by commas. For the identity matrix this gives " 1 0 0 0, 0 1 0 0, 0 0 1 0, 0 0 0 1".
         ''' </summary>
         Public Overrides Function ToString() As String
-            Dim retval As String = ""
             Dim returnStr As String = ""
-            retval = MyBase.ToString
             returnStr &= " " & Me.m_a.X.ToString & " " & Me.m_a.Y.ToString & " " & Me.m_a.Z.ToString & " " & Me.m_a.s.ToString & ","
             returnStr &= " " & Me.m_b.X.ToString & " " & Me.m_b.Y.ToString & " " & Me.m_b.Z.ToString & " " & Me.m_b.s.ToString & ","
             returnStr &= " " & Me.m_c.X.ToString & " " & Me.m_c.Y.ToString & " " & Me.m_c.Z.ToString & " " & Me.m_c.s.ToString & ","

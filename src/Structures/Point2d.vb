@@ -63,9 +63,6 @@ Namespace Structures
             ' construction, and a new point starts at (0, 0).
             Me.m_x = 0.0
             Me.m_y = 0.0
-
-            Me.m_x = 0.0
-            Me.m_y = 0.0
         End Sub
     End Class
 

@@ -82,9 +82,6 @@ Namespace Structures
             Me.m_R = 255
             Me.m_G = 255
             Me.m_B = 255
-            Me.m_R = 255
-            Me.m_G = 255
-            Me.m_B = 255
         End Sub
 
         ''' <summary>
