@@ -210,10 +210,9 @@ Partial Public Class RGBColorSlider
         m_ColDialog.Color = Color.FromArgb(255, m_Red, m_Green, m_Blue)
         m_ColDialog.AllowFullOpen = True
         m_ColDialog.FullOpen = True
-        Dim result As Integer = m_ColDialog.ShowDialog()
 
-        ' 1 is DialogResult.OK; Cancel leaves the colour unchanged.
-        If result = 1 Then
+        ' Cancel leaves the colour unchanged.
+        If m_ColDialog.ShowDialog() = DialogResult.OK Then
             If m_ColDialog.Color.R <> m_Red Or m_ColDialog.Color.G <> m_Green Or m_ColDialog.Color.B <> m_Blue Then
                 R = m_ColDialog.Color.R
                 G = m_ColDialog.Color.G
