@@ -155,11 +155,11 @@ Public Class MoveControlButtons
     Private Sub btn_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The offset has alpha 0, so only R, G and B change and the button's opacity stays as it
         ' is.
-        sender.BackColor = ColorAdd(CType(sender.BackColor, Drawing.Color), Color.FromArgb(0, 32, 32, 32))
+        sender.BackColor = ColorAdd(sender.BackColor, Color.FromArgb(0, 32, 32, 32))
         sender.Refresh()
     End Sub
     Private Sub btn_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
-        sender.BackColor = ColorSubtract(CType(sender.BackColor, Drawing.Color), Color.FromArgb(0, 32, 32, 32))
+        sender.BackColor = ColorSubtract(sender.BackColor, Color.FromArgb(0, 32, 32, 32))
         sender.Refresh()
     End Sub
     Private Function ColorAdd(ByVal col1 As System.Drawing.Color, ByVal col2 As System.Drawing.Color) As System.Drawing.Color
@@ -178,7 +178,7 @@ Public Class MoveControlButtons
         ElseIf b < 0 Then
             Return 0
         Else
-            Return CType(b, Byte)
+            Return b
         End If
     End Function
     ''' <summary>
@@ -195,7 +195,7 @@ Public Class MoveControlButtons
             m_IntervallCount = 0
             ' Stepping down would undershoot TimeMin here, so the interval is set to TimeMin
             ' instead.
-            If Timer1.Interval >= (+m_TimeMin + m_TimeDecrement) Then
+            If Timer1.Interval >= (m_TimeMin + m_TimeDecrement) Then
                 Timer1.Interval -= m_TimeDecrement
             Else
                 Timer1.Interval = m_TimeMin
