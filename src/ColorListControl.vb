@@ -9,7 +9,7 @@ Option Compare Text
     ''' One row: the swatch, ID and RGB text labels. The default constructor gives three new empty
     ''' labels.
     ''' </summary>
-    Class ColorLli
+    Class ColorListItem
         Public Sub New()
             'Nothing
         End Sub
@@ -47,7 +47,7 @@ Option Compare Text
         End Property
     End Class
 
-    Dim m_List As New List(Of ColorLli)
+    Dim m_List As New List(Of ColorListItem)
 
     Dim iOrgWidth As Integer = 215
 
@@ -66,7 +66,7 @@ Option Compare Text
         If m_List.Count = 0 Then
             m_ListColors = New List(Of Color)
             m_ListID = New List(Of Integer)
-            m_List = New List(Of ColorLli)
+            m_List = New List(Of ColorListItem)
         End If
         Button1.Visible = False
 
@@ -151,21 +151,21 @@ Option Compare Text
         AddHandler ctrlID.TextChanged, AddressOf labelchange
         AddHandler ctrlID.MouseMove, AddressOf RaiseColorOverEvent
 
-        Dim ctrlRBGstr As New Label
-        ctrlRBGstr.Name = "rgblbl" & m_ListID.Count
-        ctrlRBGstr.Text = "  " & r & " , " & g & " , " & b
-        ctrlRBGstr.AutoSize = False
-        ctrlRBGstr.Height = 20
-        ctrlRBGstr.Width = 150
-        ctrlRBGstr.BorderStyle = BorderStyle.FixedSingle
-        ctrlRBGstr.Font = New Font("Arial", 10.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
-        Panel1.Controls.Add(ctrlRBGstr)
-        RemoveHandler ctrlRBGstr.TextChanged, AddressOf labelchange
-        RemoveHandler ctrlRBGstr.MouseMove, AddressOf RaiseColorOverEvent
-        AddHandler ctrlRBGstr.TextChanged, AddressOf labelchange
-        AddHandler ctrlRBGstr.MouseMove, AddressOf RaiseColorOverEvent
+        Dim ctrlRGBstr As New Label
+        ctrlRGBstr.Name = "rgblbl" & m_ListID.Count
+        ctrlRGBstr.Text = "  " & r & " , " & g & " , " & b
+        ctrlRGBstr.AutoSize = False
+        ctrlRGBstr.Height = 20
+        ctrlRGBstr.Width = 150
+        ctrlRGBstr.BorderStyle = BorderStyle.FixedSingle
+        ctrlRGBstr.Font = New Font("Arial", 10.0!, FontStyle.Regular, GraphicsUnit.Point, CType(0, Byte))
+        Panel1.Controls.Add(ctrlRGBstr)
+        RemoveHandler ctrlRGBstr.TextChanged, AddressOf labelchange
+        RemoveHandler ctrlRGBstr.MouseMove, AddressOf RaiseColorOverEvent
+        AddHandler ctrlRGBstr.TextChanged, AddressOf labelchange
+        AddHandler ctrlRGBstr.MouseMove, AddressOf RaiseColorOverEvent
 
-        Dim collst As New ColorLli(ctrlColor, ctrlID, ctrlRBGstr)
+        Dim collst As New ColorListItem(ctrlColor, ctrlID, ctrlRGBstr)
         m_List.Add(collst)
 
         'hmm lets stop scrolling and resizing, by rendering the list all at once not just the new line
