@@ -152,11 +152,11 @@ Public Class ColorSchema
 
 	Private Sub tooltip_MouseHover(ByVal sender As Object, ByVal e As EventArgs)
 		' Leaves the Hand cursor in place; other controls show Help while hovered.
-		If CType(sender.Cursor, Cursor) <> Cursors.Hand Then sender.Cursor = Cursors.Help
+		If sender.Cursor <> Cursors.Hand Then sender.Cursor = Cursors.Help
 	End Sub
 
 	Private Sub tooltip_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
-		If CType(sender.cursor, Cursor) = Cursors.Help Then sender.Cursor = Cursors.Default
+		If sender.cursor = Cursors.Help Then sender.Cursor = Cursors.Default
 	End Sub
 
 #End Region

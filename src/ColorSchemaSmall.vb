@@ -180,11 +180,11 @@ Public Class ColorSchemaSmall
 
     Private Sub tooltip_MouseHover(ByVal sender As Object, ByVal e As EventArgs)
         ' The schema buttons use the Hand cursor, so only controls without it switch to Help.
-        If CType(sender.Cursor, Cursor) <> Cursors.Hand Then sender.Cursor = Cursors.Help
+        If sender.Cursor <> Cursors.Hand Then sender.Cursor = Cursors.Help
     End Sub
 
     Private Sub tooltip_MouseLeave(ByVal sender As Object, ByVal e As EventArgs)
         ' Only a Help cursor set on hover is reset, so other cursors are left as they were.
-        If CType(sender.cursor, Cursor) = Cursors.Help Then sender.Cursor = Cursors.Default
+        If sender.cursor = Cursors.Help Then sender.Cursor = Cursors.Default
     End Sub
 End Class

@@ -146,12 +146,12 @@ Imports System.ComponentModel
 
     Private Sub tooltip_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
         ' A Hand cursor is left as it is; only other cursors are swapped for Help.
-        If CType(sender.Cursor, Cursor) <> Cursors.Hand Then sender.Cursor = Cursors.Help
+        If sender.Cursor <> Cursors.Hand Then sender.Cursor = Cursors.Help
     End Sub
 
     Private Sub tooltip_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Only the Help cursor set on hover is undone, so any other cursor is kept.
-        If CType(sender.cursor, Cursor) = Cursors.Help Then sender.Cursor = Cursors.Default
+        If sender.cursor = Cursors.Help Then sender.Cursor = Cursors.Default
     End Sub
 
 

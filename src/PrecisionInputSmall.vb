@@ -109,10 +109,10 @@ Imports System.ComponentModel
         ' so this runs, and ValueChanged is raised, more than once per change.
         prpPrecision.Tag = CInt(sender.tag)
         For lp = 0 To prpPrecision.Controls.Count - 1
-            Dim ttmp = prpPrecision.Controls(lp).GetType
+            Dim mControltype As Type = prpPrecision.Controls(lp).GetType
             ' Only radio buttons are greyed, so the label keeps its yellow text; the type name is
             ' compared case-insensitively.
-            If LCase(ttmp.ToString) = LCase("System.Windows.Forms.Radiobutton") Then
+            If LCase(mControltype.ToString) = LCase("System.Windows.Forms.Radiobutton") Then
                 prpPrecision.Controls(lp).ForeColor = Color.Gray
             End If
         Next
