@@ -57,17 +57,17 @@ Public Class ColorSchemaSmall
         AddHandler(ByVal value As CheckChange)
             ' Handlers are kept in an ArrayList, so subscribing twice runs the handler twice, and
             ' Remove drops only the first match.
-            eventshandlers.Add([value])
+            eventshandlers.Add(value)
         End AddHandler
         RemoveHandler(ByVal value As CheckChange)
-            eventshandlers.Remove([value])
+            eventshandlers.Remove(value)
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal SelectedSchema As Integer)
             Dim evh As CheckChange
             For Each evh In eventshandlers.ToArray()
                 ' Handlers always receive this control, not the myself argument, and run in
                 ' subscription order. An exception in one stops the rest.
-                evh(Me, [SelectedSchema])
+                evh(Me, SelectedSchema)
             Next
         End RaiseEvent
     End Event
