@@ -74,7 +74,7 @@ Imports System.ComponentModel
         End RemoveHandler
         RaiseEvent(ByVal myself As Object)
             ' Runs in subscription order, once per Add, so a handler added twice runs twice.
-            ' Adding or removing a handler inside this loop makes the ArrayList enumerator throw.
+            ' The loop runs over a copy, so a handler may add or remove handlers.
             For Each handler As ValueChange In valchangeeventshandlers.ToArray()
                 handler.Invoke(Me)
             Next

@@ -112,8 +112,7 @@ Partial Public Class TextInputbox
         End RemoveHandler
         RaiseEvent(ByVal myself As Object, ByVal bError As Boolean)
             ' Handlers run in the order they were added, and Me is always passed as the
-            ' sender. A handler must not add or remove ErrorStatusChanged handlers while the
-            ' event is being raised, because that changes the list during enumeration.
+            ' sender. The loop runs over a copy, so a handler may add or remove handlers.
             For Each handler As ErrorValue In eventshandlers.ToArray()
                 handler.Invoke(Me, bError)
             Next
